@@ -270,6 +270,7 @@ Public Class Form1
         For i As Integer = 0 To DataGridView1.SelectedCells.Count - 1
 
             index = DataGridView1.SelectedCells(i).RowIndex
+            If DataGridView1.Rows(index).Cells(3).Value Is Nothing Then Continue For ' Mono selects a new row before its values are set
 
             TextBox2.Text = DataGridView1.Rows(index).Cells(2).Value
 

@@ -200,6 +200,7 @@ Public Class MYSQLForm1
         Dim MyIndex As Integer
         For i As Integer = 0 To DataGridView1.SelectedCells.Count - 1
             MyIndex = DataGridView1.SelectedCells(i).RowIndex
+            If DataGridView1.Rows(MyIndex).Cells(3).Value Is Nothing Then Continue For ' Mono selects a new row before its values are set
             ' Setting the folder rebuilds ComboBox1's items, so the section has to be set after
             ' it. Setting the section can raise SelectedIndexChanged, which clears the title, code
             ' and note boxes, so those three are filled last. When several cells are selected, the

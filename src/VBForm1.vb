@@ -555,6 +555,7 @@ Public Class VBForm1
         ' When several cells are selected, the last one processed decides what the boxes show.
         For k As Integer = 0 To DataGridView1.SelectedCells.Count - 1 Step +1
             i = DataGridView1.SelectedCells(k).RowIndex
+            If DataGridView1.Rows(i).Cells(3).Value Is Nothing Then Continue For ' Mono selects a new row before its values are set
             TextBox2.Text = DataGridView1.Rows(i).Cells(2).Value
             ' Turns "<ss>" back into line breaks, the reverse of the replacement made on save.
             TextBox3.Text = DataGridView1.Rows(i).Cells(3).Value.Replace("<ss>", ControlChars.Lf)

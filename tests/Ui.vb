@@ -1,0 +1,83 @@
+Imports System.IO
+Imports System.Reflection
+Imports System.Threading
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Runs a job of the program the way a user would under Mono: each job on its own UI thread (so
+''' the forms' default instances are new), with the data files next to the program, which is also
+''' the current folder, and with every modal box answered and its text kept.
+''' </summary>
+Public Module Ui
+    Public ReadOnly DataFiles As String() = {"VBAForm1.yam", "VBAForm3.yam", "MYSQLForm1.yam", "MYSQLForm2.yam", "VBForm1.yam"}
+    Public ReadOnly Messages As New List(Of String)
+    Public SaveDialog As FileDialog
+    Public SaveName As String
+
+    Public Sub Run(job As Action)
+        Dim failure As Exception = Nothing
+        Messages.Clear()
+        SaveDialog = Nothing
+        Dim worker As New Thread(
+            Sub()
+                Dim answer As New Windows.Forms.Timer With {.Interval = 50}
+                AddHandler answer.Tick, AddressOf AnswerDialogs
+                Try
+                    Directory.SetCurrentDirectory(Application.StartupPath)
+                    ClearData()
+                    For Each name In DataFiles
+                        File.WriteAllText(name, "")
+                    Next
+                    answer.Start()
+                    job()
+                Catch ex As Exception
+                    failure = ex
+                Finally
+                    answer.Stop()
+                    For Each f In Application.OpenForms.Cast(Of Form)().ToList()
+                        f.Dispose()
+                    Next
+                    ClearData()
+                End Try
+            End Sub)
+        worker.SetApartmentState(ApartmentState.STA)
+        worker.Start()
+        worker.Join()
+        If failure IsNot Nothing Then Throw New Exception(failure.ToString(), failure)
+    End Sub
+
+    Private Sub ClearData()
+        For Each name In Directory.GetFiles(".", "*.yam")
+            File.Delete(name)
+        Next
+    End Sub
+
+    ''' <summary>Closes each open message box, keeping its text, and fills in a save dialog.</summary>
+    Private Sub AnswerDialogs(sender As Object, e As EventArgs)
+        For Each f In Application.OpenForms.Cast(Of Form)().ToList()
+            If f.GetType().Name = "MessageBoxForm" Then
+                Messages.Add(CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)))
+                f.Close()
+            ElseIf f.GetType().Name = "DialogForm" AndAlso SaveDialog IsNot Nothing Then
+                Dim field = Function(name As String) GetType(FileDialog).GetField(name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(SaveDialog)
+                DirectCast(field("fileNameComboBox"), ComboBox).Text = SaveName
+                Click(field("openSaveButton"))
+            End If
+        Next
+    End Sub
+
+    ''' <summary>Raises an item's Click as a user's click does, whether or not the item is enabled.</summary>
+    Public Sub Click(item As Object)
+        item.GetType().GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {GetType(EventArgs)}, Nothing).Invoke(item, {EventArgs.Empty})
+    End Sub
+
+    ''' <summary>The titles (third column) of the grid rows that are shown.</summary>
+    Public Function Shown(grid As DataGridView, Optional column As Integer = 2) As String()
+        Return grid.Rows.Cast(Of DataGridViewRow)().Where(Function(r) r.Visible).Select(Function(r) CStr(r.Cells(column).Value)).ToArray()
+    End Function
+
+    Public Function OpenForm(Of T As Form)() As T
+        Return Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(f) f.Visible)
+    End Function
+End Module
