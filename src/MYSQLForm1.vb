@@ -28,6 +28,7 @@ Public Class MYSQLForm1
     '---------------------- اغلاق النموذج ----------------------'
     Private Sub MYSQLForm1_Closing(sender As Object, e As CancelEventArgs) Handles Me.Closing
         ' Other screens are only hidden, so closing this one ends the whole application.
+        RemoveHandler Me.Closing, AddressOf MYSQLForm1_Closing ' Mono's Application.Exit raises Closing again
         Application.Exit()
     End Sub
 

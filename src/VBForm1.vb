@@ -44,6 +44,7 @@ Public Class VBForm1
 
         ' لغلق البرنامج بشكل نهائى
 
+        RemoveHandler MyBase.Closing, AddressOf VBForm1_Closing ' Mono's Application.Exit raises Closing again
         Application.Exit()
 
     End Sub

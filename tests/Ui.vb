@@ -67,14 +67,22 @@ Public Module Ui
         Next
     End Sub
 
-    ''' <summary>Raises an item's Click as a user's click does, whether or not the item is enabled.</summary>
-    Public Sub Click(item As Object)
-        item.GetType().GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {GetType(EventArgs)}, Nothing).Invoke(item, {EventArgs.Empty})
+    ''' <summary>Calls an item's Click handlers as a user's click does, whether or not the item is enabled.</summary>
+    Public Sub Click(item As ComponentModel.Component)
+        Dim owner = If(TypeOf item Is Control, GetType(Control), GetType(ToolStripItem))
+        Dim key = owner.GetField("ClickEvent", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing)
+        Dim handlers = DirectCast(GetType(ComponentModel.Component).GetProperty("Events", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(item), ComponentModel.EventHandlerList)
+        DirectCast(handlers(key), EventHandler).Invoke(item, EventArgs.Empty)
     End Sub
 
     ''' <summary>The titles (third column) of the grid rows that are shown.</summary>
     Public Function Shown(grid As DataGridView, Optional column As Integer = 2) As String()
         Return grid.Rows.Cast(Of DataGridViewRow)().Where(Function(r) r.Visible).Select(Function(r) CStr(r.Cells(column).Value)).ToArray()
+    End Function
+
+    ''' <summary>A control or toolbar item of a form, by its designer name.</summary>
+    Public Function Part(form As Form, name As String) As Object
+        Return form.GetType().GetProperty(name, BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(form)
     End Function
 
     Public Function OpenForm(Of T As Form)() As T
