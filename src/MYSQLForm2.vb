@@ -56,6 +56,7 @@ Public Class MYSQLForm2
         ' wins.
         For i = 0 To DataGridView1.SelectedCells.Count - 1
             index = DataGridView1.SelectedCells.Item(i).RowIndex
+            If DataGridView1.Rows.Item(index).Cells(0).Value Is Nothing Then Continue For ' Mono selects a new row before its values are set
             TBX1.Text = DataGridView1.Rows.Item(index).Cells(0).Value
             TBX2.Text = DataGridView1.Rows.Item(index).Cells(1).Value
             TBX3.Text = DataGridView1.Rows.Item(index).Cells(2).Value

@@ -53,16 +53,22 @@ Public Module Ui
         Next
     End Sub
 
-    ''' <summary>Closes each open message box, keeping its text, and fills in a save dialog.</summary>
+    ''' <summary>Answers each open message box (Yes where it asks), keeping its text, and fills in a save dialog.</summary>
     Private Sub AnswerDialogs(sender As Object, e As EventArgs)
         For Each f In Application.OpenForms.Cast(Of Form)().ToList()
             If f.GetType().Name = "MessageBoxForm" Then
-                Messages.Add(CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)))
-                f.Close()
+                Dim field = Function(name As String) f.GetType().GetField(name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)
+                Messages.Add(CStr(field("msgbox_text")))
+                Dim choices = DirectCast(field("buttons"), Button()).Where(Function(b) b IsNot Nothing).ToList()
+                If choices.Count = 0 Then Continue For
+                choices.OrderBy(Function(b) b.DialogResult <> DialogResult.Yes).First().PerformClick()
             ElseIf f.GetType().Name = "DialogForm" AndAlso SaveDialog IsNot Nothing Then
-                Dim field = Function(name As String) GetType(FileDialog).GetField(name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(SaveDialog)
+                Dim dialog = SaveDialog
+                SaveDialog = Nothing
+                Dim field = Function(name As String) GetType(FileDialog).GetField(name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(dialog)
                 DirectCast(field("fileNameComboBox"), ComboBox).Text = SaveName
-                Click(field("openSaveButton"))
+                ' Clicked after this tick, so that a box the click opens is answered by the next ones.
+                f.BeginInvoke(New Action(Sub() Click(field("openSaveButton"))))
             End If
         Next
     End Sub
