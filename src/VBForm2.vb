@@ -137,20 +137,20 @@ Public Class VBForm2
             "        Dim i As Integer = " & grid & ".SelectedCells(k).RowIndex"}
         code.AddRange(names.Select(Function(n, i) "        " & n & ".Text = " & grid & ".Rows(i).Cells(" & i & ").Value"))
         code.AddRange({"    Next", "End Sub", ""})
-        For Each task In {"Edit Data|EditData|" & record, "Delete Data|DeleteData|" & mark}
-            Dim part() As String = task.Split({"|"c}, 3)
-            code.AddRange({
-                "'" & part(0),
-                "Private Sub " & part(1) & "()",
-                "    Dim readText() As String = File.ReadAllLines(" & path & ")",
-                "    For k As Integer = 0 To readText.Length - 1",
-                "        If readText(k).Split(""|"")(0).Trim = " & key & ".Trim Then",
-                "            readText(k) = " & part(2),
-                "        End If",
-                "    Next",
-                "    File.WriteAllLines(" & path & ", readText)",
-                "End Sub", ""})
-        Next
+        ' EditData and DeleteData differ only in what a matching line becomes.
+        Dim rewrite = Function(title As String, name As String, line As String) New String() {
+            "'" & title,
+            "Private Sub " & name & "()",
+            "    Dim readText() As String = File.ReadAllLines(" & path & ")",
+            "    For k As Integer = 0 To readText.Length - 1",
+            "        If readText(k).Split(""|"")(0).Trim = " & key & ".Trim Then",
+            "            readText(k) = " & line,
+            "        End If",
+            "    Next",
+            "    File.WriteAllLines(" & path & ", readText)",
+            "End Sub", ""}
+        code.AddRange(rewrite("Edit Data", "EditData", record))
+        code.AddRange(rewrite("Delete Data", "DeleteData", mark))
         TextBox7.Text = String.Join(vbNewLine, code)
     End Sub
 End Class

@@ -149,7 +149,7 @@ Public Class LibraryTests
                 Ui.Click(library.Part(button))
                 For Each pair In {New String() {first, firstForm}, New String() {second, secondForm}}
                     library.Part("ComboBox1").Text = pair(0)
-                    Dim opened = Application.OpenForms.Cast(Of Form)().Single(Function(f) f.GetType().Name = pair(1))
+                    Dim opened = Ui.Showing(pair(1))
                     Assert.True(opened.Visible)
                     Assert.False(form.Visible)
                     opened.Close()

@@ -1,9 +1,5 @@
 ''' <summary>The moves between the forms: Form1's toolbar, the three libraries' menus, and closing.</summary>
 Public Class NavigationTests
-    Private Shared Function Showing(name As String) As Form
-        Return Application.OpenForms.Cast(Of Form)().Single(Function(f) f.GetType().Name = name AndAlso f.Visible)
-    End Function
-
     <Fact>
     Public Sub Form1ToolbarOpensItsWritersAndClosingOneShowsForm1Again()
         Ui.Run(
@@ -12,7 +8,7 @@ Public Class NavigationTests
                 main.Show()
                 For Each move In {"ToolStripButton5 Form2", "ToolStripButton7 Form3", "ToolStripButton6 Form4", "ToolStripButton11 Form5", "ToolStripButton12 Form6", "ToolStripButton8 Form7"}
                     Ui.Click(Ui.Part(main, move.Split(" "c)(0)))
-                    Dim opened = Showing(move.Split(" "c)(1))
+                    Dim opened = Ui.Showing(move.Split(" "c)(1))
                     Assert.False(main.Visible)
                     opened.Close()
                     Assert.True(main.Visible)
@@ -30,7 +26,7 @@ Public Class NavigationTests
                                   "كاتباكوادفيجوالبيسكToolStripMenuItem VBForm1", "قواعدبياناتMySqlToolStripMenuItem MYSQLForm1", "كاتباكوادالاكسلToolStripMenuItem Form1"}
                     Dim before = current
                     Ui.Click(Ui.Part(current, move.Split(" "c)(0)))
-                    current = Showing(move.Split(" "c)(1))
+                    current = Ui.Showing(move.Split(" "c)(1))
                     Assert.False(before.Visible)
                 Next
                 For Each library In {Function() As Form

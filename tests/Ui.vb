@@ -91,6 +91,11 @@ Public Module Ui
         Return form.GetType().GetProperty(name, BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(form)
     End Function
 
+    ''' <summary>The one shown form of the named class.</summary>
+    Public Function Showing(name As String) As Form
+        Return Application.OpenForms.Cast(Of Form)().Single(Function(f) f.GetType().Name = name AndAlso f.Visible)
+    End Function
+
     Public Function OpenForm(Of T As Form)() As T
         Return Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(f) f.Visible)
     End Function
