@@ -90,7 +90,7 @@ Public Class Form2
     ''' </summary>
     Private Sub DeleteData()
         If TextBox5.Text.Trim <> "" Then
-            Dim path As String = Application.StartupPath & "/VBAForm2.yam"
+            Dim path As String = "VBAForm2.yam"
             Dim delete As String = "-|-"
 
             If File.Exists(path) Then
@@ -160,7 +160,7 @@ Public Class Form2
         For i As Integer = 0 To DataGridView1.RowCount - 1
             TextBox7.Text = TextBox7.Text + ".Range(" + Chr(34) & DataGridView1.Rows(i).Cells(1).Value & Chr(34) + " & LastRow).Value = " & SheetTBX.Text & ".Range(" + Chr(34) & DataGridView1.Rows(i).Cells(0).Value & Chr(34) + ")" + ".Value" & vbNewLine
         Next
-        TextBox7.Text = TextBox7.Text + "End With" + vbNewLine + "Else" + vbNewLine + "MsgBox SearchCell & " + Chr(34) + " This Record Is not Found " + Chr(34) + vbNewLine + "End If" + vbNewLine + SheetTBX.Text + ".Activate" + vbNewLine + "Application.ScreenUpdating = True" + vbNewLine + "End Sub"
+        TextBox7.Text = TextBox7.Text + "End With" + vbNewLine + "Else" + vbNewLine + "MsgBox SearchCell & " + Chr(34) + " This Record Already Exists " + Chr(34) + vbNewLine + "End If" + vbNewLine + SheetTBX.Text + ".Activate" + vbNewLine + "Application.ScreenUpdating = True" + vbNewLine + "End Sub"
     End Sub
     ''' <summary>
     ''' Reverse of the copy: the found row's mapped columns are read back into the form-sheet cells.
@@ -260,9 +260,8 @@ Public Class Form2
         Button2.PerformClick()
         SaveFileDialog1.Filter = "TXT Files |*.bas"
         If SaveFileDialog1.ShowDialog = DialogResult.OK Then
-            ' True appends. Saving over an existing .bas file adds the macros after its old
-            ' content.
-            WT = New StreamWriter(SaveFileDialog1.FileName, True)
+            ' False replaces the content of a file that the user chose to overwrite.
+            WT = New StreamWriter(SaveFileDialog1.FileName, False)
             Dim line As String
             line = TextBox7.Text
             WT.WriteLine(line)

@@ -9,7 +9,7 @@ Public Class Form3
     Private Sub Form3_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Replaces the designer icon with the icon associated with the running executable.
         SetIcon()
-        ' The grid is filled at load, so VBAForm3.yam must already exist or the reader throws.
+        ' The grid is filled at load; with no VBAForm3.yam yet it stays empty.
         Call show_dataGridView()
         Call DatabaseTBX.Focus()
     End Sub
@@ -51,6 +51,7 @@ Public Class Form3
     Public Sub show_dataGridView()
         'for show data in dataGridView
         Me.DataGridView1.Rows.Clear()
+        If Not File.Exists("VBAForm3.yam") Then Exit Sub
         'for Reading from file
         Dim line As String
         Using reader As StreamReader = New StreamReader("VBAForm3.yam")
@@ -89,7 +90,7 @@ Public Class Form3
         If TextBox5.Text.Trim.Equals("") Then
             Exit Sub
         End If
-        Dim path = Application.StartupPath + "/VBAForm3.yam"
+        Dim path = "VBAForm3.yam"
         'Clear and delete data
         Dim cleaner As String = "-|-"
         'For Updating The file
@@ -205,7 +206,7 @@ Public Class Form3
                       vbNewLine &
                       "Else" &
                       vbNewLine &
-                      "MsgBox SearchCell & "" This Record Is not Found """ &
+                      "MsgBox SearchCell & "" This Record Already Exists """ &
                       vbNewLine &
                       "End If" &
                       vbNewLine &
@@ -469,9 +470,8 @@ Public Class Form3
         Call Button2.PerformClick()
         Me.SaveFileDialog1.Filter = "TXT Files |*.bas"
         If Me.SaveFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            ' The writer opens in append mode, so saving over an existing file adds the macros
-            ' after its current content.
-            Dim writer As New IO.StreamWriter(SaveFileDialog1.FileName, True)
+            ' The writer replaces the content of a file that the user chose to overwrite.
+            Dim writer As New IO.StreamWriter(SaveFileDialog1.FileName, False)
             Dim data As String = ""
             data = Me.TextBox7.Text
             writer.WriteLine(data)

@@ -15,6 +15,7 @@ Public Class Form4
     End Sub
     Public Sub show_dataGridView()
         DataGridView1.Rows.Clear()
+        If Not File.Exists("VBAForm3.yam") Then Exit Sub
         ' The file is opened relative to the current working directory, not the executable's
         ' folder. Each line must contain a "|"; a line without one makes theData(1) throw.
         Using RS As New StreamReader("VBAForm3.yam")
@@ -58,7 +59,7 @@ TBX1.Text & ".List = .Range(""" & TBX3.Text & ":" & TBX4.Text & """ & LastRow).V
         If CBX1.Text = "تصدير لصناديق النصوص" Then
             TextBox7.Text = "Sub ExtractData()" & vbCrLf & _
             "Dim RowNumber As Integer" & vbCrLf & _
-            "For RowNumber = 1 To " & TBX1.Text & ".ListCount" & vbCrLf & _
+            "For RowNumber = 1 To " & TBX1.Text & ".ListCount - 1" & vbCrLf & _
             "If (" & TBX1.Text & ".Selected(RowNumber) = True) Then" & vbCrLf
             ' The grid row index becomes the list column index, so row 0 maps to column 0. The
             ' grid order must therefore match the list's column order.

@@ -106,7 +106,7 @@ End Sub"
         End If
         If CBX1.Text = "اعادة تعيين صورة" Then
             ' Only this task and the delete task emit bare statements rather than a whole Sub.
-            TextBox7.Text = "" & TBX4.Text & ".Picture = Nothing"
+            TextBox7.Text = "Set " & TBX4.Text & ".Picture = Nothing"
         End If
         If CBX1.Text = "ترحيل الصورة الى ورقة العمل لطباعتها" Then
             TextBox7.Text = "Sub showImageInWorksheet()

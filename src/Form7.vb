@@ -151,8 +151,8 @@ Public Class Form7
             TextBox7.Text = TextBox7.Text & "If .Show <> 0 Then" & vbNewLine _
            & "FileSourcePath = .SelectedItems(1)" & vbNewLine _
            & "Set OpenBook = Application.Workbooks.Open(FileSourcePath)" & vbNewLine _
-           & "OpenBook.Sheet1.Range(""A1:E20"").Copy" & vbNewLine _
-           & "ThisWorkbook.Sheet1.Range(""A10"").PasteSpecial xlPasteValues" & vbNewLine _
+           & "OpenBook.Sheets(1).Range(""A1:E20"").Copy" & vbNewLine _
+           & "Sheet1.Range(""A10"").PasteSpecial xlPasteValues" & vbNewLine _
            & "OpenBook.Close False" & vbNewLine _
            & "Else" & vbNewLine _
            & "MsgBox (""No File Detected "")" & vbNewLine _
@@ -217,7 +217,7 @@ Public Class Form7
              & "PathName = """ & TBX4.Text & """" & vbNewLine _
              & "FileName = Dir(PathName, vbDirectory)" & vbNewLine _
              & "Do While FileName <> """"" & vbNewLine _
-             & "If GetAttr(PathName & FileName) = vbDirectory Then" & vbNewLine _
+             & "If (GetAttr(PathName & FileName) And vbDirectory) = vbDirectory Then" & vbNewLine _
               & "Debug.Print FileName" & vbNewLine _
               & "End If" & vbNewLine _
               & "FileName = Dir()" & vbNewLine _

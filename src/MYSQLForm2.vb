@@ -1,5 +1,7 @@
 Imports System.IO
 Public Class MYSQLForm2
+    ' "table|column" of the record shown in the boxes, the one that EditData replaces.
+    Private EditKey As String = ""
 
     Private Sub MYSQLForm2_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         SetIcon()
@@ -26,6 +28,7 @@ Public Class MYSQLForm2
         ' when the line is read back.
         SaveData.WriteLine(Data)
         SaveData.Close()
+        EditKey = TBX1.Text & "|" & TBX2.Text
     End Sub
     '============================================================================================================================================================================
     'function show data
@@ -33,8 +36,8 @@ Public Class MYSQLForm2
         ' Clearing the rows raises SelectionChanged. With nothing selected, FromDataGridView
         ' changes none of the boxes.
         DataGridView1.Rows.Clear()
-        ' The file must exist before the form loads, because opening a missing file with
-        ' StreamReader throws.
+        ' With no file yet, the grid stays empty.
+        If Not IO.File.Exists("MYSQLForm2.yam") Then Exit Sub
         Using File As New StreamReader("MYSQLForm2.yam")
             Do While File.Peek <> -1
                 Dim row As String = File.ReadLine
@@ -62,6 +65,7 @@ Public Class MYSQLForm2
             TBX3.Text = DataGridView1.Rows.Item(index).Cells(2).Value
             TBX4.Text = DataGridView1.Rows.Item(index).Cells(3).Value
             TBX5.Text = DataGridView1.Rows.Item(index).Cells(4).Value
+            EditKey = TBX1.Text & "|" & TBX2.Text
         Next i
 
     End Sub
@@ -70,7 +74,7 @@ Public Class MYSQLForm2
     Private Sub EditData()
         If TBX2.Text.Trim <> "" Then
             'File Path
-            Dim filename As String = Application.StartupPath & "\" & "MYSQLForm2.yam"
+            Dim filename As String = "MYSQLForm2.yam"
             'data
             Dim Data As String = TBX1.Text + "|" + TBX2.Text + "|" + TBX3.Text + "|" + TBX4.Text + "|" + TBX5.Text
             'read file
@@ -80,12 +84,13 @@ Public Class MYSQLForm2
                 Dim row As Integer = 0
                 For row = 0 To lines.Length - 1
                     Dim data2() As String = lines(row).Split("|"c)
-                    ' Matching uses only the column name, so every line with that name is
-                    ' replaced, whatever its table.
-                    If data2(1).Trim = TBX2.Text.Trim Then lines(row) = Data
+                    ' Only the record shown in the boxes is replaced, so its table and column
+                    ' names may be changed too.
+                    If data2(0) & "|" & data2(1) = EditKey Then lines(row) = Data
                 Next
                 'write file
                 IO.File.WriteAllLines(filename, lines)
+                EditKey = TBX1.Text & "|" & TBX2.Text
             Else
                 MsgBox("The File is not Found")
             End If
@@ -96,7 +101,7 @@ Public Class MYSQLForm2
     Private Sub DeleteData()
         If TBX2.Text.Trim <> "" Then
             'File path
-            Dim filename As String = Application.StartupPath & "\" & "MYSQLForm2.yam"
+            Dim filename As String = "MYSQLForm2.yam"
             'tag as -
             Dim Data As String = "-|-|-|-|-"
             If IO.File.Exists(filename) Then
@@ -105,9 +110,8 @@ Public Class MYSQLForm2
                 For row = 0 To lines.Length - 1
                     'split file
                     Dim data2() As String = lines(row).Split("|"c)
-                    ' As in EditData, every line whose column name matches is marked, across all
-                    ' tables.
-                    If data2(1).Trim = TBX2.Text.Trim Then lines(row) = Data
+                    ' Only the column of the table named in TBX1 is marked.
+                    If data2(0).Trim = TBX1.Text.Trim And data2(1).Trim = TBX2.Text.Trim Then lines(row) = Data
                 Next
                 'write file
                 IO.File.WriteAllLines(filename, lines)
@@ -142,11 +146,12 @@ Public Class MYSQLForm2
     '============================================================================================================================================================================
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         TextBox7.Text = ""
-        ' The table name comes from TBX1, while the column lines below come from every grid row,
-        ' whatever table each row names.
+        ' The table name comes from TBX1, and so do the column lines below: rows of other tables are
+        ' skipped.
         Dim txt_Start As String = "DROP TABLE IF EXISTS " & TBX1.Text & ";" & vbNewLine & "CREATE TABLE " & TBX1.Text & " (" & vbNewLine
         Dim txt1 As String = ""
         For i As Integer = 0 To DataGridView1.RowCount - 1
+            If DataGridView1.Rows(i).Cells(0).Value <> TBX1.Text Then Continue For
             ' Each row becomes a line such as "id     INTEGER     NOT NULL     AUTO_INCREMENT,".
             ' The trailing comma holds because the PRIMARY KEY clause always follows.
             txt1 = txt1 + DataGridView1.Rows(i).Cells(1).Value & "     " & TextBox7.Text + DataGridView1.Rows(i).Cells(2).Value & "     " & DataGridView1.Rows(i).Cells(3).Value & "     " & DataGridView1.Rows(i).Cells(4).Value & "," & vbNewLine

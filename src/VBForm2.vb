@@ -56,7 +56,7 @@ Public Class VBForm2
     ''' </summary>
     Private Sub DeleteData()
         If TextBox5.Text.Trim <> "" Then
-            Dim path As String = Application.StartupPath & "/VBForm2.yam"
+            Dim path As String = "VBForm2.yam"
             If File.Exists(path) Then
                 Dim lines() As String = File.ReadAllLines(path)
                 For i As Integer = 0 To lines.Length - 1

@@ -65,7 +65,7 @@ Public Class VBForm3
         If TextBox5.Text.Trim.Equals("") Then
             Exit Sub
         End If
-        Dim path = Application.StartupPath + "/VBForm3.yam"
+        Dim path = "VBForm3.yam"
         If (File.Exists(path)) Then
             Dim data() As String = System.IO.File.ReadAllLines(path)
             For s = 0 To data.Length - 1

@@ -25,6 +25,8 @@ Public Class GeneratorTests
     Public Sub Form2KeepsCellRowsAndWritesSavesAndLinksTheSevenMacros()
         Ui.Run(
             Sub()
+                ' Started from another folder: the mapping rows are kept in the current one.
+                Directory.SetCurrentDirectory(Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "VBA.Tests")).FullName)
                 Dim form = VBA.My.MyProject.Forms.Form2
                 form.Show()
                 form.SheetTBX.Text = "Sheet1" : form.DatabaseTBX.Text = "Sheet2" : form.SearchCell.Text = "B2" : form.SearchColumn.Text = "A"
@@ -45,6 +47,7 @@ Public Class GeneratorTests
                 Assert.Contains("LastRow=Sheet2.Range(""A"" & Rows.Count).End(xlUp).Row", code)
                 Assert.Contains(".Range(""B"" & LastRow).Value = Sheet1.Range(""C3"").Value", code)
                 Assert.Contains("Set SearchResultCell =  Sheet2.Range(""A:A"").Find(SearchCell, , xlValues, xlWhole)", code)
+                Assert.Contains("End With" & vbNewLine & "Else" & vbNewLine & "MsgBox SearchCell & "" This Record Already Exists """, code)
                 Assert.Contains("Sheet1.Range(""B2"") = """"", code)
                 Assert.DoesNotContain("D4", code)
 
@@ -52,7 +55,7 @@ Public Class GeneratorTests
                 File.WriteAllText(saved, "' kept" & vbLf)
                 Ui.SaveDialog = form.SaveFileDialog1 : Ui.SaveName = saved
                 Ui.Click(form.Button3)
-                Assert.Equal("' kept" & vbLf & code & Environment.NewLine, File.ReadAllText(saved))
+                Assert.Equal(code & Environment.NewLine, File.ReadAllText(saved))
                 File.Delete(saved)
 
                 Ui.Click(form.Button5)
@@ -64,6 +67,7 @@ Public Class GeneratorTests
     Public Sub Form3KeepsControlRowsAndWritesSavesAndLinksTheSevenMacros()
         Ui.Run(
             Sub()
+                File.Delete("VBAForm3.yam")
                 Dim form = VBA.My.MyProject.Forms.Form3
                 form.Show()
                 form.DatabaseTBX.Text = "Sheet2" : form.SearchCell.Text = "TextBox1" : form.SearchColumn.Text = "A"
@@ -91,7 +95,7 @@ Public Class GeneratorTests
                 File.WriteAllText(saved, "' kept" & vbLf)
                 Ui.SaveDialog = form.SaveFileDialog1 : Ui.SaveName = saved
                 Ui.Click(form.Button3)
-                Assert.Equal("' kept" & vbLf & code & Environment.NewLine, File.ReadAllText(saved))
+                Assert.Equal(code & Environment.NewLine, File.ReadAllText(saved))
                 File.Delete(saved)
 
                 Ui.Click(form.Button5)
@@ -108,7 +112,9 @@ Public Class GeneratorTests
                 form.Show()
                 form.TBX8.Text = "3"
                 Assert.Contains("TBX1.List = .Range(""TBX3:TBX4"" & LastRow).Value", Write(form, "جلب البيانات", "1 2 3 4 5 6"))
-                Assert.Contains("TextBox1.text = TBX1.List(RowNumber, 0)" & vbCrLf & "ComboBox1.text = TBX1.List(RowNumber, 1)" & vbCrLf & "End If", Write(form, "تصدير لصناديق النصوص", "1"))
+                Dim export = Write(form, "تصدير لصناديق النصوص", "1")
+                Assert.Contains("For RowNumber = 1 To TBX1.ListCount - 1" & vbCrLf, export)
+                Assert.Contains("TextBox1.text = TBX1.List(RowNumber, 0)" & vbCrLf & "ComboBox1.text = TBX1.List(RowNumber, 1)" & vbCrLf & "End If", export)
                 Assert.Contains("If InStr(1, TBX1.List(i, 2), Trim(TBX7.value)) = 0 Then", Write(form, "تصفية البيانات", "1 7 8", "TBX8"))
                 Assert.Contains("If TBX1.List(i, 2) = """" Then", Write(form, "اخفاء صف الخلية الفارغة", "1 8", "TBX8"))
                 Assert.Contains("Me.TBX1.Selected(i + 1) = True", Write(form, "زر السابق و التالى", "1 7"))
@@ -134,7 +140,7 @@ Public Class GeneratorTests
                 form.Show()
                 Assert.Contains("TBX1.TBX4.Picture = LoadPicture(imgDestination)" & vbLf & "free_image = ""\Images\"" & TBX1.TBX2", Write(form, "ادخال الصورة الى قاعدة البيانات", "1 2 3 4").Replace(vbCrLf, vbLf))
                 Assert.Contains("MyUrl =filepath & TBX3.value", Write(form, "اظهار الصوره فى النموذج", "1 3 4"))
-                Assert.Equal("TBX4.Picture = Nothing", Write(form, "اعادة تعيين صورة", "4"))
+                Assert.Equal("Set TBX4.Picture = Nothing", Write(form, "اعادة تعيين صورة", "4"))
                 Assert.Contains("TBX5.Shapes.AddPicture Filename:=ThisWorkbook.Path & Application.PathSeparator & TBX3.Value", Write(form, "ترحيل الصورة الى ورقة العمل لطباعتها", "3 5"))
                 Assert.Contains("For Each pics In TBX5.Pictures", Write(form, "حذف كل الصور من ورقة عمل", "5"))
             End Sub)
@@ -154,12 +160,14 @@ Public Class GeneratorTests
                 Assert.Contains(".Filters.Add ""PDF Files"", ""*.pdf""" & vbCrLf & "If .Show <> 0 Then" & vbCrLf & "FileSourcePath = .SelectedItems(1)" & vbCrLf & "MsgBox (FileSourcePath)", Write(form, "نافذة حوارية لاختيار ملف", "1 2"))
                 form.TBX2.Text = "صورة"
                 Assert.Contains("*.gif;*.jpg;*.jpeg;*.GIF;*.JPG;*.JPEG""" & vbCrLf & "If .Show <> 0 Then" & vbCrLf & "FileSourcePath = .SelectedItems(1)" & vbCrLf & "ActiveWorkbook.FollowHyperlink", Write(form, "نافذة حوارية لفتح ملف", "1 2"))
-                Assert.Contains("Set OpenBook = Application.Workbooks.Open(FileSourcePath)", Write(form, "نافذة حوارية لفتح ملف اكسل و نسخ نطاق", "1"))
+                Assert.Contains("Set OpenBook = Application.Workbooks.Open(FileSourcePath)" & vbCrLf & "OpenBook.Sheets(1).Range(""A1:E20"").Copy", Write(form, "نافذة حوارية لفتح ملف اكسل و نسخ نطاق", "1"))
                 Assert.Contains("NewFolder = ThisWorkbook.Path & Application.PathSeparator & ""TBX3""", Write(form, "انشاء مجلد فى نفس مسار كتاب العمل الحالى", "3"))
                 Assert.Contains("NewFolder = ""TBX4\TBX3""", Write(form, "انشاء مجلد فى مسار محدد", "3 4"))
                 Assert.Contains("FileName = Dir(""TBX4"")" & vbCrLf & "MsgBox FileName", Write(form, "الحصول على اسم الملف من المسار الخاص به", "4"))
                 Assert.Contains("MsgBox ""File Doesn't Exist""", Write(form, "التأكد من وجود ملف", "4"))
-                Assert.Contains("FileName = Dir(PathName & ""\*.xls?"")", Write(form, "الحصول على محتويات مجلد معين", "4"))
+                Dim folder = Write(form, "الحصول على محتويات مجلد معين", "4")
+                Assert.Contains("FileName = Dir(PathName & ""\*.xls?"")", folder)
+                Assert.Contains("If (GetAttr(PathName & FileName) And vbDirectory) = vbDirectory Then", folder)
             End Sub)
     End Sub
 
@@ -200,9 +208,17 @@ Public Class GeneratorTests
                 For Each sample In form.ComboBox2.Items
                     form.ComboBox2.Text = sample
                     Ui.Click(form.Button3)
-                    samples.Add(form.TextBox7.Text.Split({vbNewLine}, StringSplitOptions.None)(0))
+                    samples.Add(form.TextBox7.Text)
                 Next
-                Assert.Equal({"Dim SelectedRange As Range", "Sub CountCellsByColor()", "Sub SumCellsByFontColor()", "Sub InsertRand()"}, samples)
+                Assert.Equal({"Dim SelectedRange As Range", "Sub CountCellsByColor()", "Sub SumCellsByFontColor()", "Sub InsertRand()"}, samples.Select(Function(s) s.Split({vbNewLine}, StringSplitOptions.None)(0)))
+                ' Each prompt that is cancelled is checked, and the sum keeps decimals.
+                Dim cancelled = Function(name As String) "Type:=8)" & vbNewLine & "On Error GoTo 0" & vbNewLine & "If " & name & " Is Nothing Then" & vbNewLine & "MsgBox (""لم يتم ادخال الخلية "")"
+                Assert.Contains(cancelled("ColoredCell"), samples(1))
+                Assert.Contains(cancelled("ColoredCell"), samples(2))
+                Assert.Contains("Dim sumRes As Double", samples(2))
+                Assert.Contains("Dim num1 As Variant" & vbNewLine & "Dim num2 As Variant", samples(3))
+                Assert.Contains("Type:=1)" & vbNewLine & "On Error GoTo 0" & vbNewLine & "If VarType(num1) = vbBoolean Then", samples(3))
+                Assert.Contains("Type:=1)" & vbNewLine & "On Error GoTo 0" & vbNewLine & "If VarType(num2) = vbBoolean Then", samples(3))
             End Sub)
     End Sub
 
@@ -212,24 +228,24 @@ Public Class GeneratorTests
             Sub()
                 Dim form = VBA.My.MyProject.Forms.MYSQLForm2
                 form.Show()
-                form.TBX1.Text = "items"
-                For Each row In {"id|INTEGER|NOT NULL|AUTO_INCREMENT", "name|VARCHAR(100)|NULL|", "cat|INTEGER|NULL|", "old|DATE|NULL|"}
+                For Each row In {"items|id|INTEGER|NOT NULL|AUTO_INCREMENT", "items|name|VARCHAR(100)|NULL|", "items|cat|INTEGER|NULL|", "items|old|DATE|NULL|", "cats|name|VARCHAR(100)|NULL|", "cats|old|DATE|NULL|"}
                     Dim part = row.Split("|"c)
-                    form.TBX2.Text = part(0) : form.TBX3.Text = part(1) : form.TBX4.Text = part(2) : form.TBX5.Text = part(3)
+                    form.TBX1.Text = part(0) : form.TBX2.Text = part(1) : form.TBX3.Text = part(2) : form.TBX4.Text = part(3) : form.TBX5.Text = part(4)
                     Ui.Click(form.Button1)
                 Next
+                ' The picked column of one table is edited, renamed too, and one is deleted: the other table's columns of the same names stay.
                 form.DataGridView1.CurrentCell = form.DataGridView1.Rows(1).Cells(1)
                 Assert.Equal("items name VARCHAR(100) NULL", String.Join(" ", form.TBX1.Text, form.TBX2.Text, form.TBX3.Text, form.TBX4.Text))
-                form.TBX4.Text = "NOT NULL"
+                form.TBX2.Text = "title" : form.TBX4.Text = "NOT NULL"
                 Ui.Click(form.Button3)
-                form.TBX2.Text = "old"
+                form.TBX1.Text = "items" : form.TBX2.Text = "old"
                 Ui.Click(form.Button4)
-                Assert.Equal({"items|id|INTEGER|NOT NULL|AUTO_INCREMENT", "items|name|VARCHAR(100)|NOT NULL|", "items|cat|INTEGER|NULL|", "-|-|-|-|-"}, File.ReadAllLines("MYSQLForm2.yam"))
+                Assert.Equal({"items|id|INTEGER|NOT NULL|AUTO_INCREMENT", "items|title|VARCHAR(100)|NOT NULL|", "items|cat|INTEGER|NULL|", "-|-|-|-|-", "cats|name|VARCHAR(100)|NULL|", "cats|old|DATE|NULL|"}, File.ReadAllLines("MYSQLForm2.yam"))
 
                 form.TBX6.Text = "id" : form.TBX7.Text = "cats"
                 Ui.Click(form.Button2)
                 Assert.Equal("DROP TABLE IF EXISTS items;" & vbCrLf & "CREATE TABLE items (" & vbCrLf &
-                             "id     INTEGER     NOT NULL     AUTO_INCREMENT," & vbCrLf & "name     VARCHAR(100)     NOT NULL     ," & vbCrLf & "cat     INTEGER     NULL     ," & vbCrLf &
+                             "id     INTEGER     NOT NULL     AUTO_INCREMENT," & vbCrLf & "title     VARCHAR(100)     NOT NULL     ," & vbCrLf & "cat     INTEGER     NULL     ," & vbCrLf &
                              "PRIMARY KEY(id)" & vbCrLf & ");", form.TextBox7.Text.Replace(vbLf, vbCrLf).Replace(vbCr & vbCrLf, vbCrLf))
                 form.TBX8.Text = "cat"
                 Ui.Click(form.Button2)

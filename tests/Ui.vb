@@ -48,7 +48,7 @@ Public Module Ui
     End Sub
 
     Private Sub ClearData()
-        For Each name In Directory.GetFiles(".", "*.yam")
+        For Each name In Directory.GetFiles(".", "*.yam").Concat(Directory.GetFiles(Application.StartupPath, "*.yam"))
             File.Delete(name)
         Next
     End Sub
