@@ -1,5 +1,7 @@
 Imports System.IO
 Public Class Form1
+    ' Set by InsertData once the record is written, so a refused insert keeps the boxes.
+    Private Inserted As Boolean
 
     'ORDER
     Private Sub ToolStripButton1_Click(sender As Object, e As EventArgs) Handles ToolStripButton1.Click
@@ -124,7 +126,9 @@ Public Class Form1
     'BUTTON INSERT
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
 
+        Inserted = False
         CheckData()
+        If Not Inserted Then Exit Sub
         Dim tx As String = TextBox1.Text
         Dim com As String = ComboBox1.Text
 
@@ -148,11 +152,12 @@ Public Class Form1
             Dim val As String
             Dim writer As New StreamWriter("VBAForm1.yam", True)
             ' Each record is one line: folder|section|title|code|note. Line feeds in the code and
-            ' note are stored as "<ss>" so that a record stays on one line. A "|" inside any field
-            ' would shift every field after it.
-            val = TextBox1.Text & "|" & ComboBox1.Text & "|" & TextBox2.Text & "|" & TextBox3.Text.Replace(vbLf, "<ss>") & "|" & TextBox4.Text.Replace(vbLf, "<ss>")
+            ' note are stored as "<ss>" so that a record stays on one line, and a "|" in them as
+            ' "<sep>". A "|" inside the other fields would shift every field after it.
+            val = TextBox1.Text & "|" & ComboBox1.Text & "|" & TextBox2.Text & "|" & TextBox3.Text.Replace(vbLf, "<ss>").Replace("|", "<sep>") & "|" & TextBox4.Text.Replace(vbLf, "<ss>").Replace("|", "<sep>")
             writer.WriteLine(val)
             writer.Close()
+            Inserted = True
         End If
 
     End Sub
@@ -163,9 +168,8 @@ Public Class Form1
                 MessageBox.Show("من فضلك ادخل عنوان مناسب")
 
             Else
-                ' Opening throws if the file is absent. The catch below then shows the message and
-                ' nothing is inserted.
-                Dim sr As New StreamReader("VBAForm1.yam")
+                ' An absent file is created empty, so the first record can be inserted.
+                Dim sr As New StreamReader(New FileStream("VBAForm1.yam", FileMode.OpenOrCreate))
                 Dim LINE As String = ""
                 Dim Flag As Boolean = False
                 Do
@@ -174,10 +178,10 @@ Public Class Form1
                     ' scan just as the end of the file does. Titles after it are not checked.
                     If LINE <> Nothing Then
                         Dim LINES() As String = LINE.Split("|")
-                        ' This is an exact, untrimmed match, unlike the trimmed match used by edit
-                        ' and delete. Deleted records carry "-" as their title, so the title "-"
-                        ' counts as taken once anything has been deleted.
-                        If LINES(2) = TextBox2.Text Then
+                        ' Titles are trimmed, as edit and delete match them. Deleted records carry
+                        ' "-" as their title, so the title "-" counts as taken once anything has
+                        ' been deleted.
+                        If LINES(2).Trim = TextBox2.Text.Trim Then
                             MessageBox.Show("هذا العنوان مكرر مسبقا")
                             Flag = True
                             Exit Do
@@ -200,8 +204,8 @@ Public Class Form1
     'BUTTON EDIT
     Private Sub EditData()
         If TextBox1.Text.Trim <> "" Then
-            Dim path As String = Application.StartupPath & "\VBAForm1.yam"
-            Dim val As String = TextBox1.Text & "|" & ComboBox1.Text & "|" & TextBox2.Text & "|" & TextBox3.Text.Replace(vbLf, "<ss>") & "|" & TextBox4.Text.Replace(vbLf, "<ss>")
+            Dim path As String = "VBAForm1.yam"
+            Dim val As String = TextBox1.Text & "|" & ComboBox1.Text & "|" & TextBox2.Text & "|" & TextBox3.Text.Replace(vbLf, "<ss>").Replace("|", "<sep>") & "|" & TextBox4.Text.Replace(vbLf, "<ss>").Replace("|", "<sep>")
             If File.Exists(path) Then
                 Dim lines As String() = File.ReadAllLines(path)
                 For i As Integer = 0 To lines.Length - 1
@@ -224,7 +228,7 @@ Public Class Form1
     'BUTTON DELETE
     Private Sub DeleteData()
         If TextBox1.Text.Trim <> "" Then
-            Dim path As String = Application.StartupPath & "\VBAForm1.yam"
+            Dim path As String = "VBAForm1.yam"
             ' A delete overwrites the record in place instead of removing the line. Every record
             ' whose trimmed title matches is replaced.
             Dim val As String = TextBox1.Text & "|-|-|-|-"
@@ -248,6 +252,7 @@ Public Class Form1
     Public Sub ShowdataGridView()
 
         DataGridView1.Rows.Clear()
+        If Not File.Exists("VBAForm1.yam") Then Exit Sub
 
         Using SR As New StreamReader("VBAForm1.yam")
             Do Until SR.Peek = -1
@@ -266,7 +271,7 @@ Public Class Form1
 
         Dim index As Integer
         ' With several cells selected, the row of the last one fills the boxes. "<ss>" is turned
-        ' back into line feeds for display.
+        ' back into line feeds for display, and "<sep>" into "|".
         For i As Integer = 0 To DataGridView1.SelectedCells.Count - 1
 
             index = DataGridView1.SelectedCells(i).RowIndex
@@ -274,8 +279,8 @@ Public Class Form1
 
             TextBox2.Text = DataGridView1.Rows(index).Cells(2).Value
 
-            TextBox3.Text = DataGridView1.Rows(index).Cells(3).Value.Replace("<ss>", ControlChars.Lf)
-            TextBox4.Text = DataGridView1.Rows(index).Cells(4).Value.Replace("<ss>", ControlChars.Lf)
+            TextBox3.Text = DataGridView1.Rows(index).Cells(3).Value.Replace("<ss>", ControlChars.Lf).Replace("<sep>", "|")
+            TextBox4.Text = DataGridView1.Rows(index).Cells(4).Value.Replace("<ss>", ControlChars.Lf).Replace("<sep>", "|")
 
         Next
     End Sub
@@ -379,7 +384,8 @@ Public Class Form1
 
     Private Sub Button7_Click(sender As Object, e As EventArgs) Handles Button7.Click
 
-        Clipboard.SetText(TextBox3.Text)
+        ' Clipboard.SetText rejects an empty string, so an empty box is skipped.
+        If TextBox3.Text <> "" Then Clipboard.SetText(TextBox3.Text)
 
     End Sub
     Private Sub TextBox4_LinkClicked(sender As Object, e As LinkClickedEventArgs) Handles TextBox4.LinkClicked

@@ -1,6 +1,8 @@
 Imports System.ComponentModel
 
 Public Class MYSQLForm1
+    ' Set by InsertData once the record is written, so a refused insert keeps the boxes.
+    Private Inserted As Boolean
 
     '---------------------- الانتقال لاكواد الاكسال ----------------------'
     Private Sub كاتباكوادفيجوالبيسكToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles كاتباكوادفيجوالبيسكToolStripMenuItem.Click
@@ -87,11 +89,13 @@ Public Class MYSQLForm1
             Dim MyAddress As String = "MYSQLForm1.yam"
             Dim W As New IO.StreamWriter(MyAddress, True)
             ' Each line holds five fields separated by "!": folder, section, title, code, note. A
-            ' "!" inside any field shifts the later fields when the line is split. Line feeds are
-            ' stored as "<ss>" so each record stays on one line.
-            Dim MyData As String = TextBox1.Text & "!" & ComboBox1.Text & "!" & TextBox2.Text & "!" & TextBox3.Text.Replace(ControlChars.Lf, "<ss>") & "!" & TextBox4.Text.Replace(ControlChars.Lf, "<ss>")
+            ' "!" in the code or note is stored as "<sep>"; one inside the other fields shifts the
+            ' later fields when the line is split. Line feeds are stored as "<ss>" so each record
+            ' stays on one line.
+            Dim MyData As String = TextBox1.Text & "!" & ComboBox1.Text & "!" & TextBox2.Text & "!" & TextBox3.Text.Replace(ControlChars.Lf, "<ss>").Replace("!", "<sep>") & "!" & TextBox4.Text.Replace(ControlChars.Lf, "<ss>").Replace("!", "<sep>")
             W.WriteLine(MyData)
             W.Close()
+            Inserted = True
         Else
             MessageBox.Show("من فضلك اختار القسم المناسب")
         End If
@@ -103,9 +107,8 @@ Public Class MYSQLForm1
             If TextBox2.Text.Trim = "" Then
                 MessageBox.Show("من فضلك ادخل عنوان مناسب")
             Else
-                ' If the file does not exist this throws, and the error is shown instead of
-                ' inserting.
-                Dim R As New IO.StreamReader("MYSQLForm1.yam")
+                ' An absent file is created empty, so the first record can be inserted.
+                Dim R As New IO.StreamReader(New IO.FileStream("MYSQLForm1.yam", IO.FileMode.OpenOrCreate))
                 Dim A As String = ""
                 Dim MyCheck As Boolean = False
                 Do
@@ -114,10 +117,9 @@ Public Class MYSQLForm1
                     ' just like the end of the file.
                     If A <> Nothing Then
                         Dim B() As String = A.Split("!")
-                        ' Here the title is compared without trimming, while edit and delete trim
-                        ' it. A line with fewer than three fields throws, and the Catch below
-                        ' shows the message.
-                        If B(2) = TextBox2.Text Then
+                        ' The title is trimmed, as edit and delete match it. A line with fewer than
+                        ' three fields throws, and the Catch below shows the message.
+                        If B(2).Trim = TextBox2.Text.Trim Then
                             MessageBox.Show("هذا العنوان مكرر مسبقا")
                             MyCheck = True
                             Exit Do
@@ -137,8 +139,8 @@ Public Class MYSQLForm1
     '---------------------- تحديث البيانات ----------------------'
     Private Sub EditData()
         If Not TextBox1.Text.Trim = "" Then
-            Dim MyAddress As String = Application.StartupPath & "\MYSQLForm1.yam"
-            Dim MyData As String = TextBox1.Text & "!" & ComboBox1.Text & "!" & TextBox2.Text & "!" & TextBox3.Text.Replace(ControlChars.Lf, "<ss>") & "!" & TextBox4.Text.Replace(ControlChars.Lf, "<ss>")
+            Dim MyAddress As String = "MYSQLForm1.yam"
+            Dim MyData As String = TextBox1.Text & "!" & ComboBox1.Text & "!" & TextBox2.Text & "!" & TextBox3.Text.Replace(ControlChars.Lf, "<ss>").Replace("!", "<sep>") & "!" & TextBox4.Text.Replace(ControlChars.Lf, "<ss>").Replace("!", "<sep>")
             If IO.File.Exists(MyAddress) Then
                 Dim A() As String = IO.File.ReadAllLines(MyAddress)
                 For i As Integer = 0 To A.Length - 1
@@ -159,7 +161,7 @@ Public Class MYSQLForm1
     '---------------------- مسح البيانات ----------------------'
     Private Sub DeleteData()
         If Not TextBox1.Text.Trim = "" Then
-            Dim MyAddress As String = Application.StartupPath & "\MYSQLForm1.yam"
+            Dim MyAddress As String = "MYSQLForm1.yam"
             ' A deleted record keeps its line with the folder only, for example "شروحات!-!-!-!-".
             ' The grid skips it because its section is "-".
             Dim MyData As String = TextBox1.Text & "!-!-!-!-"
@@ -183,6 +185,7 @@ Public Class MYSQLForm1
     '---------------------- لعرض البيانات في الجدول ----------------------'
     Sub ShowdataGridView()
         DataGridView1.Rows.Clear()
+        If Not IO.File.Exists("MYSQLForm1.yam") Then Exit Sub
         Using r As New IO.StreamReader("MYSQLForm1.yam")
             While Not r.Peek = -1
                 Dim X As String = r.ReadLine
@@ -209,9 +212,9 @@ Public Class MYSQLForm1
             TextBox1.Text = DataGridView1.Rows(MyIndex).Cells(0).Value
             ComboBox1.Text = DataGridView1.Rows(MyIndex).Cells(1).Value
             TextBox2.Text = DataGridView1.Rows(MyIndex).Cells(2).Value
-            ' Restores the line feeds that were stored as "<ss>".
-            TextBox3.Text = DataGridView1.Rows(MyIndex).Cells(3).Value.Replace("<ss>", ControlChars.Lf)
-            TextBox4.Text = DataGridView1.Rows(MyIndex).Cells(4).Value.Replace("<ss>", ControlChars.Lf)
+            ' Restores the line feeds and "!" that were stored as "<ss>" and "<sep>".
+            TextBox3.Text = DataGridView1.Rows(MyIndex).Cells(3).Value.Replace("<ss>", ControlChars.Lf).Replace("<sep>", "!")
+            TextBox4.Text = DataGridView1.Rows(MyIndex).Cells(4).Value.Replace("<ss>", ControlChars.Lf).Replace("<sep>", "!")
         Next
     End Sub
 
@@ -299,7 +302,8 @@ Public Class MYSQLForm1
 
     '---------------------- لنسخ كل الكود ----------------------'
     Private Sub Button7_Click_1(sender As Object, e As EventArgs) Handles Button7.Click
-        Clipboard.SetText(TextBox3.Text)
+        ' Clipboard.SetText rejects an empty string, so an empty box is skipped.
+        If TextBox3.Text <> "" Then Clipboard.SetText(TextBox3.Text)
     End Sub
 
     '---------------------- لنسخ الكود المحدد ----------------------'
@@ -341,8 +345,11 @@ Public Class MYSQLForm1
     Private Sub Button1_Click_1(sender As Object, e As EventArgs) Handles Button1.Click
         ' Reloading the grid clears and re-adds rows, which raises SelectionChanged and overwrites
         ' the folder and section boxes. They are saved first and restored afterwards, folder
-        ' before section, because setting the folder clears ComboBox1's items.
+        ' before section, because setting the folder clears ComboBox1's items. A refused insert
+        ' changes nothing and keeps the boxes.
+        Inserted = False
         CheckData()
+        If Not Inserted Then Exit Sub
         Dim A As String = TextBox1.Text
         Dim C As String = ComboBox1.Text
         ShowdataGridView()

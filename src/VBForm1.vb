@@ -2,6 +2,10 @@ Imports System.IO
 
 Public Class VBForm1
 
+    ' Set by InsertData once the record is written, so a refused insert keeps the boxes.
+
+    Private Inserted As Boolean
+
     Private Sub VBForm1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         ' Call this Function to Load Data
@@ -298,10 +302,12 @@ Public Class VBForm1
 
             ' Set Data First
 
+            ' A "!" in the code or note is stored as "<sep>", so it does not split the record.
+
             Dim myLine As String = TextBox1.Text & "!" _
                 & ComboBox1.Text & "!" & TextBox2.Text & "!" _
-                & TextBox3.Text.Replace(vbLf, "<ss>") & "!" _
-                & TextBox4.Text.Replace(vbLf, "<ss>")
+                & TextBox3.Text.Replace(vbLf, "<ss>").Replace("!", "<sep>") & "!" _
+                & TextBox4.Text.Replace(vbLf, "<ss>").Replace("!", "<sep>")
 
 
             'Write Data and Add New Line
@@ -311,6 +317,8 @@ Public Class VBForm1
             'Save Data to File
 
             myWriter.Close()
+
+            Inserted = True
 
 
         End If
@@ -333,9 +341,9 @@ Public Class VBForm1
                 Dim myReader As StreamReader
 
 
-                ' Open the File
+                ' Open the File; an absent file is created empty, so the first record can be added
 
-                myReader = New StreamReader("VBForm1.yam")
+                myReader = New StreamReader(New FileStream("VBForm1.yam", FileMode.OpenOrCreate))
 
 
                 Dim myString As String = ""
@@ -352,9 +360,9 @@ Public Class VBForm1
 
                         Dim mySplit() As String = myString.Split("!")
 
-                        ' Titles are compared exactly here, with no trimming. Any read or split
+                        ' Titles are trimmed, as edit and delete match them. Any read or split
                         ' error goes to the Catch below, and then nothing is inserted.
-                        If mySplit(2) = TextBox2.Text Then
+                        If mySplit(2).Trim = TextBox2.Text.Trim Then
 
                             MessageBox.Show("هذا العنوان مكرر مسبقا")
 
@@ -400,14 +408,14 @@ Public Class VBForm1
 
             ' restorage final file path to save the file
 
-            Dim filePath As String = Application.StartupPath & "\VBForm1.yam"
+            Dim filePath As String = "VBForm1.yam"
 
             ' Set Data First
 
             Dim myLine As String = TextBox1.Text & "!" _
                 & ComboBox1.Text & "!" & TextBox2.Text & "!" _
-                & TextBox3.Text.Replace(vbLf, "<ss>") & "!" _
-                & TextBox4.Text.Replace(vbLf, "<ss>")
+                & TextBox3.Text.Replace(vbLf, "<ss>").Replace("!", "<sep>") & "!" _
+                & TextBox4.Text.Replace(vbLf, "<ss>").Replace("!", "<sep>")
 
             ' check the File 
 
@@ -465,7 +473,7 @@ Public Class VBForm1
 
             ' restorage final file path to save the file
 
-            Dim filePath As String = Application.StartupPath & "\VBForm1.yam"
+            Dim filePath As String = "VBForm1.yam"
 
             ' Set Data First
 
@@ -520,6 +528,8 @@ Public Class VBForm1
 
         DataGridView1.Rows.Clear()
 
+        If Not File.Exists("VBForm1.yam") Then Exit Sub
+
         ' تحميل البيانات التى تم تخزينها قبل ذلك 
 
         Using myReader As StreamReader = New StreamReader("VBForm1.yam")
@@ -535,8 +545,8 @@ Public Class VBForm1
                 If mySplit(1) <> "-" Then
 
                     ' Each record needs exactly five "!"-separated fields: folder, section, title,
-                    ' code, note. A field that contains "!" would shift the later fields, and a
-                    ' line with fewer than five fields throws here.
+                    ' code, note. A folder, section or title that contains "!" would shift the later
+                    ' fields, and a line with fewer than five fields throws here.
                     DataGridView1.Rows.Add(mySplit(0), mySplit(1), mySplit(2), mySplit(3), mySplit(4))
 
                 End If
@@ -558,9 +568,10 @@ Public Class VBForm1
             i = DataGridView1.SelectedCells(k).RowIndex
             If DataGridView1.Rows(i).Cells(3).Value Is Nothing Then Continue For ' Mono selects a new row before its values are set
             TextBox2.Text = DataGridView1.Rows(i).Cells(2).Value
-            ' Turns "<ss>" back into line breaks, the reverse of the replacement made on save.
-            TextBox3.Text = DataGridView1.Rows(i).Cells(3).Value.Replace("<ss>", ControlChars.Lf)
-            TextBox4.Text = DataGridView1.Rows(i).Cells(4).Value.Replace("<ss>", ControlChars.Lf)
+            ' Turns "<ss>" back into line breaks and "<sep>" into "!", the reverse of the
+            ' replacements made on save.
+            TextBox3.Text = DataGridView1.Rows(i).Cells(3).Value.Replace("<ss>", ControlChars.Lf).Replace("<sep>", "!")
+            TextBox4.Text = DataGridView1.Rows(i).Cells(4).Value.Replace("<ss>", ControlChars.Lf).Replace("<sep>", "!")
 
         Next
 
@@ -673,7 +684,9 @@ Public Class VBForm1
 
         ' لنسخ الكل
 
-        Clipboard.SetText(TextBox3.Text)
+        ' Clipboard.SetText rejects an empty string, so an empty box is skipped.
+
+        If TextBox3.Text <> "" Then Clipboard.SetText(TextBox3.Text)
 
     End Sub
 
@@ -851,7 +864,11 @@ Public Class VBForm1
 
         ' أولا سوف نقوم باعداد دالة للمراجعة هل سيتم اضافة بيانات جديدة أم يوجد بيانات مكررة
 
+        Inserted = False
+
         CheckData()
+
+        If Not Inserted Then Exit Sub
 
         ' To Restorage value in TextBox1 and ComboBox1
 

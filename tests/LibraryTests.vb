@@ -16,9 +16,10 @@ Public Class LibraryTests
 
     ''' <summary>
     ''' Opens a library on three records (one in the section, one in another section, one deleted),
+    ''' or on no file,
     ''' then picks the folder with the toolbar's second button and the section in the list.
     ''' </summary>
-    Private Shared Function Open(name As String) As Library
+    Private Shared Function Open(name As String, Optional withFile As Boolean = True) As Library
         Dim library As Library
         Select Case name
             Case "Form1"
@@ -28,7 +29,8 @@ Public Class LibraryTests
             Case Else
                 library = New Library With {.Form = VBA.My.MyProject.Forms.MYSQLForm1, .File = "MYSQLForm1.yam", .Sep = "!", .Folder = "قواعد البيانات", .Section = "التعامل مع القواعد"}
         End Select
-        File.WriteAllLines(library.File, {library.Line(library.Section, "t1", "a<ss>b", "n<ss>m"), library.Line("قسم اخر", "t2", "c", "d"), library.Line("-", "-", "-", "-")})
+        File.Delete(library.File)
+        If withFile Then File.WriteAllLines(library.File, {library.Line(library.Section, "t1", "a<ss>b<sep>c", "n<ss>m"), library.Line("قسم اخر", "t2", "c", "d"), library.Line("-", "-", "-", "-")})
         library.Form.Show()
         Ui.Click(library.Part("ToolStripButton2"))
         library.Part("ComboBox1").Text = library.Section
@@ -50,7 +52,7 @@ Public Class LibraryTests
                 part("DataGridView1").CurrentCell = Nothing
                 part("DataGridView1").CurrentCell = part("DataGridView1").Rows(0).Cells(2)
                 Assert.Equal("t1", part("TextBox2").Text)
-                Assert.Equal("a" & vbLf & "b", part("TextBox3").Text)
+                Assert.Equal("a" & vbLf & "b" & library.Sep & "c", part("TextBox3").Text)
                 Assert.Equal("n" & vbLf & "m", part("TextBox4").Text)
             End Sub)
     End Sub
@@ -65,10 +67,10 @@ Public Class LibraryTests
                 Dim library = Open(name)
                 Dim part As Func(Of String, Object) = AddressOf library.Part
                 part("TextBox2").Text = "t3"
-                part("TextBox3").Text = "x" & vbLf & "y"
+                part("TextBox3").Text = "x" & vbLf & "y" & library.Sep
                 part("TextBox4").Text = "z"
                 Ui.Click(part("Button1"))
-                Assert.Equal(library.Line(library.Section, "t3", "x<ss>y", "z"), File.ReadAllLines(library.File).Last())
+                Assert.Equal(library.Line(library.Section, "t3", "x<ss>y<sep>", "z"), File.ReadAllLines(library.File).Last())
                 Assert.Equal({"t1", "t3"}, Ui.Shown(part("DataGridView1")))
 
                 part("TextBox2").Text = "t3"
@@ -102,9 +104,10 @@ Public Class LibraryTests
                 part("TextBox2").Text = " "
                 Ui.Click(part("Button1"))
                 Assert.Contains("من فضلك ادخل عنوان مناسب", Ui.Messages)
-                part("TextBox2").Text = "t1"
+                part("TextBox2").Text = "t1" : part("TextBox3").Text = "code"
                 Ui.Click(part("Button1"))
                 Assert.Contains("هذا العنوان مكرر مسبقا", Ui.Messages)
+                Assert.Equal("t1 code", part("TextBox2").Text & " " & part("TextBox3").Text)
 
                 Ui.Messages.Clear()
                 part("ComboBox1").SelectedIndex = -1
@@ -112,7 +115,25 @@ Public Class LibraryTests
                 part("TextBox2").Text = "t9"
                 Ui.Click(part("Button1"))
                 Assert.Contains("من فضلك اختار القسم المناسب", Ui.Messages)
+                Assert.Equal("t9", part("TextBox2").Text)
                 Assert.Equal(before, File.ReadAllText(library.File))
+            End Sub)
+    End Sub
+
+    <Theory>
+    <InlineData("Form1")>
+    <InlineData("VBForm1")>
+    <InlineData("MYSQLForm1")>
+    Public Sub FirstStartWithNoFileShowsAnEmptyGridAndTheFirstAddWritesIt(name As String)
+        Ui.Run(
+            Sub()
+                Dim library = Open(name, withFile:=False)
+                Dim part As Func(Of String, Object) = AddressOf library.Part
+                Assert.Empty(Ui.Shown(part("DataGridView1")))
+                part("TextBox2").Text = "t1" : part("TextBox3").Text = "c"
+                Ui.Click(part("Button1"))
+                Assert.Equal({library.Line(library.Section, "t1", "c", "")}, File.ReadAllLines(library.File))
+                Assert.Equal({"t1"}, Ui.Shown(part("DataGridView1")))
             End Sub)
     End Sub
 
@@ -128,6 +149,9 @@ Public Class LibraryTests
                 part("TextBox3").Select(0, 3)
                 Ui.Click(part("Button6"))
                 Assert.Equal("abc", Clipboard.GetText())
+                Ui.Click(part("Button7"))
+                Assert.Equal("abc def", Clipboard.GetText())
+                part("TextBox3").Text = ""
                 Ui.Click(part("Button7"))
                 Assert.Equal("abc def", Clipboard.GetText())
                 Ui.Click(part("Button8"))
