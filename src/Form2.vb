@@ -141,7 +141,7 @@ Public Class Form2
     ''' Cells(0) is the source cell on the form sheet, and Cells(1) is the column letter on the
     ''' database sheet.
     ''' </summary>
-    Private Sub Test1()
+    Private Sub WriteCopySheet()
         TextBox7.Text = "'Copy The Record " + vbNewLine + "Sub CopySheet()" + vbNewLine + "Application.ScreenUpdating = False" + vbNewLine + "Dim LastRow As Long" + vbNewLine + "LastRow=" + DatabaseTBX.Text + ".Range(" + Chr(34) + SearchColumn.Text + Chr(34) + " " + "& Rows.Count).End(xlUp).Row" + vbNewLine + "LastRow = LastRow + 1" + vbNewLine + "With " + DatabaseTBX.Text + vbNewLine
         ' The grid has AllowUserToAddRows off, so RowCount has no blank new-row entry and every
         ' row is a real mapping.
@@ -154,7 +154,7 @@ Public Class Form2
     ''' Looks for the search cell's value in the whole search column. xlWhole means only an exact
     ''' full-cell match counts. The record is appended only when the value is absent.
     ''' </summary>
-    Private Sub Test2()
+    Private Sub WriteCopyWithoutRepeat()
         TextBox7.Text = TextBox7.Text + "'Copy Without Repeating The search Cell in The Search Column " + vbNewLine + "Sub CopyWithoutRepeat()" + vbNewLine + "Application.ScreenUpdating = False" + vbNewLine + "Dim SearchResultCell As Range" + vbNewLine + "Dim SearchCell As String" + vbNewLine + SheetTBX.Text + ".Activate" + vbNewLine + "SearchCell = Range(" + Chr(34) + SearchCell.Text + Chr(34) + ").Value" + vbNewLine + DatabaseTBX.Text + ".Activate" + vbNewLine + "Set SearchResultCell =  " + DatabaseTBX.Text + ".Range(" + Chr(34) + SearchColumn.Text + ":" + SearchColumn.Text + Chr(34) + ").Find(SearchCell, , xlValues, xlWhole)" + vbNewLine + "If SearchResultCell Is Nothing Then" + vbNewLine
         TextBox7.Text = TextBox7.Text + "Dim LastRow As Long" + vbNewLine + "LastRow = " + DatabaseTBX.Text + ".Range(" + Chr(34) + SearchColumn.Text + Chr(34) + " " + "& rows.count).End(xlUp).Row" + vbNewLine + "LastRow = LastRow + 1" + vbNewLine + "With " + DatabaseTBX.Text + vbNewLine
         For i As Integer = 0 To DataGridView1.RowCount - 1
@@ -165,7 +165,7 @@ Public Class Form2
     ''' <summary>
     ''' Reverse of the copy: the found row's mapped columns are read back into the form-sheet cells.
     ''' </summary>
-    Private Sub Test3()
+    Private Sub WriteSearchForRecord()
         TextBox7.Text = TextBox7.Text + "'Search For Record " + vbNewLine + "Sub SearchForRecord()" + vbNewLine + "Application.ScreenUpdating = False" + vbNewLine + "Dim SearchResultCell As Range" + vbNewLine + "Dim SearchCell As String" + vbNewLine + SheetTBX.Text + ".Activate" + vbNewLine + "SearchCell = Range(" + Chr(34) + SearchCell.Text + Chr(34) + ").Value" + vbNewLine + DatabaseTBX.Text + ".Activate" + vbNewLine + "Set SearchResultCell =  " + DatabaseTBX.Text + ".Range(" + Chr(34) + SearchColumn.Text + ":" + SearchColumn.Text + Chr(34) + ").Find(SearchCell, , xlValues, xlWhole)" + vbNewLine + "If Not SearchResultCell Is Nothing Then" + vbNewLine + "SearchResultCell.Select" + vbNewLine + "Dim RowNumber As Long" + vbNewLine + "RowNumber = ActiveCell.Row" + vbNewLine + SheetTBX.Text + ".Activate" + vbNewLine
         For i As Integer = 0 To DataGridView1.RowCount - 1
             TextBox7.Text = TextBox7.Text + "Range(" + Chr(34) & DataGridView1.Rows(i).Cells(0).Value & Chr(34) + ") =  " & DatabaseTBX.Text & ".Range(" + Chr(34) & DataGridView1.Rows(i).Cells(1).Value & Chr(34) + " & RowNumber)" & vbNewLine
@@ -176,7 +176,7 @@ Public Class Form2
     ''' Overwrites the mapped columns of the found row in place. The row number comes from the
     ''' selected Find result.
     ''' </summary>
-    Private Sub Test4()
+    Private Sub WriteEditOneRecord()
         TextBox7.Text = TextBox7.Text + "'Edit The Record " + vbNewLine + "Sub EditOneRecord()" + vbNewLine + "Application.ScreenUpdating = False" + vbNewLine + "Dim SearchResultCell As Range" + vbNewLine + "Dim SearchCell As String" + vbNewLine + SheetTBX.Text + ".Activate" + vbNewLine + "SearchCell = Range(" + Chr(34) + SearchCell.Text + Chr(34) + ").Value" + vbNewLine + DatabaseTBX.Text + ".Activate" + vbNewLine + "Set SearchResultCell =  " + DatabaseTBX.Text + ".Range(" + Chr(34) + SearchColumn.Text + ":" + SearchColumn.Text + Chr(34) + ").Find(SearchCell, , xlValues, xlWhole)" + vbNewLine + "If Not SearchResultCell Is Nothing Then" + vbNewLine + "SearchResultCell.Select" + vbNewLine + "Dim RowNumber As Long" + vbNewLine + "RowNumber = ActiveCell.Row" + vbNewLine
         For i As Integer = 0 To DataGridView1.RowCount - 1
             TextBox7.Text = TextBox7.Text + " " + DatabaseTBX.Text + ".Range(" + Chr(34) & DataGridView1.Rows(i).Cells(1).Value & Chr(34) + " & RowNumber) = " & SheetTBX.Text & ".Range(" + Chr(34) & DataGridView1.Rows(i).Cells(0).Value & Chr(34) + ")" & vbNewLine
@@ -186,19 +186,19 @@ Public Class Form2
     ''' <summary>
     ''' Removes the whole database row that matched, with no prompt.
     ''' </summary>
-    Private Sub Test5()
+    Private Sub WriteDeleteRecord()
         TextBox7.Text = TextBox7.Text + "'Delete The Record" + vbNewLine + "Sub DeleteRecord()" + vbNewLine + "Application.ScreenUpdating = False" + vbNewLine + "Dim SearchResultCell As Range" + vbNewLine + "Dim SearchCell As String" + vbNewLine + SheetTBX.Text + ".Activate" + vbNewLine + "SearchCell = Range(" + Chr(34) + SearchCell.Text + Chr(34) + ").Value" + vbNewLine + DatabaseTBX.Text + ".Activate" + vbNewLine + "Set SearchResultCell =  " + DatabaseTBX.Text + ".Range(" + Chr(34) + SearchColumn.Text + ":" + SearchColumn.Text + Chr(34) + ").Find(SearchCell, , xlValues, xlWhole)" + vbNewLine + "If Not SearchResultCell Is Nothing Then" + vbNewLine + "SearchResultCell.Select" + vbNewLine + "Dim RowNumber As Long" + vbNewLine + "RowNumber = ActiveCell.Row" + vbNewLine + DatabaseTBX.Text + ".Rows(RowNumber).EntireRow.Delete" + vbNewLine + "Else" + vbNewLine + "MsgBox SearchCell & " + Chr(34) + " This Record Is not Found " + Chr(34) + vbNewLine + "End If" + vbNewLine + SheetTBX.Text + ".Activate" + vbNewLine + "Application.ScreenUpdating = True" + vbNewLine + "End Sub"
     End Sub
     ''' <summary>
     ''' vbDefaultButton2 makes No the default, so pressing Enter on the prompt keeps the row.
     ''' </summary>
-    Private Sub Test6()
+    Private Sub WriteDeleteRecordConfirmed()
         TextBox7.Text = TextBox7.Text + "'Delete The Record After User Approval" + vbNewLine + "Sub DeleteRecordConfirmed()" + vbNewLine + "Application.ScreenUpdating = False" + vbNewLine + "Dim answer As Integer" + vbNewLine + "answer = MsgBox(" + Chr(34) + "Are You sure Delete This Record?" + Chr(34) + ", vbQuestion + vbYesNo + vbDefaultButton2, " + Chr(34) + "Confirmation" + Chr(34) + ")" + vbNewLine + "If answer = vbYes Then" + vbNewLine + "Dim SearchResultCell As Range" + vbNewLine + "Dim SearchCell As String" + vbNewLine + SheetTBX.Text + ".Activate" + vbNewLine + "SearchCell = Range(" + Chr(34) + SearchCell.Text + Chr(34) + ").Value" + vbNewLine + DatabaseTBX.Text + ".Activate" + vbNewLine + "Set SearchResultCell =  " + DatabaseTBX.Text + ".Range(" + Chr(34) + SearchColumn.Text + ":" + SearchColumn.Text + Chr(34) + ").Find(SearchCell, , xlValues, xlWhole)" + vbNewLine + "If Not SearchResultCell Is Nothing Then" + vbNewLine + "SearchResultCell.Select" + vbNewLine + "Dim RowNumber As Long" + vbNewLine + "RowNumber = ActiveCell.Row" + vbNewLine + DatabaseTBX.Text + ".Rows(RowNumber).EntireRow.Delete" + vbNewLine + "Else" + vbNewLine + "MsgBox SearchCell & " + Chr(34) + " This Record Is not Found " + Chr(34) + vbNewLine + "End If" + vbNewLine + "End If" + vbNewLine + SheetTBX.Text + ".Activate" + vbNewLine + "Application.ScreenUpdating = True" + vbNewLine + "End Sub"
     End Sub
     ''' <summary>
     ''' Blanks every mapped form-sheet cell by assigning an empty string.
     ''' </summary>
-    Private Sub Test7()
+    Private Sub WriteResetSheetCells()
         TextBox7.Text = TextBox7.Text + "'Empty All Record Data From The Sheet" + vbNewLine + "Sub ResetSheetCells()" + vbNewLine + "Application.ScreenUpdating = False" + vbNewLine
         For i As Integer = 0 To DataGridView1.RowCount - 1
             TextBox7.Text = TextBox7.Text + SheetTBX.Text + ".Range(" + Chr(34) & DataGridView1.Rows(i).Cells(0).Value & Chr(34) + ")" + " = " + Chr(34) + Chr(34) & vbNewLine
@@ -206,24 +206,24 @@ Public Class Form2
         TextBox7.Text = TextBox7.Text + "Application.ScreenUpdating = True" + vbNewLine + "End Sub"
     End Sub
     ''' <summary>
-    ''' Test1 replaces the box text and the others append to it, so Test1 must run first. Blank
-    ''' lines separate the macros.
+    ''' WriteCopySheet replaces the box text and the others append to it, so WriteCopySheet must run
+    ''' first. Blank lines separate the macros.
     ''' </summary>
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         TextBox7.TextAlign = HorizontalAlignment.Left
-        Call Test1()
+        Call WriteCopySheet()
         TextBox7.Text = TextBox7.Text + vbNewLine + vbNewLine
-        Call Test2()
+        Call WriteCopyWithoutRepeat()
         TextBox7.Text = TextBox7.Text + vbNewLine + vbNewLine
-        Call Test3()
+        Call WriteSearchForRecord()
         TextBox7.Text = TextBox7.Text + vbNewLine + vbNewLine
-        Call Test4()
+        Call WriteEditOneRecord()
         TextBox7.Text = TextBox7.Text + vbNewLine + vbNewLine
-        Call Test5()
+        Call WriteDeleteRecord()
         TextBox7.Text = TextBox7.Text + vbNewLine + vbNewLine
-        Call Test6()
+        Call WriteDeleteRecordConfirmed()
         TextBox7.Text = TextBox7.Text + vbNewLine + vbNewLine
-        Call Test7()
+        Call WriteResetSheetCells()
         TextBox7.Text = TextBox7.Text + vbNewLine + vbNewLine
     End Sub
     Private Sub SheetTBX_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles SheetTBX.KeyDown

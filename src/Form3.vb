@@ -145,9 +145,9 @@ Public Class Form3
     ''' give LastRow=Sheet1.Range("A" &amp; Rows.Count).End(xlUp).Row and then .Range("B" &amp;
     ''' LastRow).Value = TextBox1.Value.
     ''' </summary>
-    Private Sub Test1()
-        ' Plain assignment clears any earlier output, so Test1 has to run before the other
-        ' generators, which append.
+    Private Sub WriteCopyRecord()
+        ' Plain assignment clears any earlier output, so WriteCopyRecord has to run before the
+        ' other generators, which append.
         Me.TextBox7.Text = "'Copy The Record " &
                       vbNewLine &
                       "Sub CopyRecord()" &
@@ -176,7 +176,7 @@ Public Class Form3
     ''' Generates CopyWithoutRepeat, which appends a row only when Find locates no whole-cell match
     ''' of the search control's value in the search column.
     ''' </summary>
-    Private Sub Test2()
+    Private Sub WriteCopyWithoutRepeat()
         Me.TextBox7.Text += "'Copy Without Repeating The search Cell in The Search Column " &
                       vbNewLine &
                       "Sub CopyWithoutRepeat()" &
@@ -219,7 +219,7 @@ Public Class Form3
     ''' Generates SearchForRecord. It runs the other way from the copy macros, loading each control
     ''' from the first matching row.
     ''' </summary>
-    Private Sub Test3()
+    Private Sub WriteSearchForRecord()
         Me.TextBox7.Text += "'Search For Record " &
                         vbNewLine &
                         "Sub SearchForRecord()" &
@@ -259,7 +259,7 @@ Public Class Form3
     ''' Generates EditOneRecord, which overwrites the first matching row with the control values.
     ''' Later duplicates are left untouched.
     ''' </summary>
-    Private Sub Test4()
+    Private Sub WriteEditOneRecord()
         Me.TextBox7.Text += "'Edit The Record " &
                    vbNewLine &
                    "Sub EditOneRecord()" &
@@ -298,7 +298,7 @@ Public Class Form3
     ''' <summary>
     ''' Generates DeleteRecord, which removes the whole first matching row with no prompt.
     ''' </summary>
-    Private Sub Test5()
+    Private Sub WriteDeleteRecord()
         Me.TextBox7.Text += "'Delete The Record" &
                             vbNewLine &
                             "Sub DeleteRecord()" &
@@ -335,7 +335,7 @@ Public Class Form3
     ''' Generates DeleteRecordAfterConfirmed. vbDefaultButton2 makes No the default, so pressing
     ''' Enter keeps the row.
     ''' </summary>
-    Private Sub Test6()
+    Private Sub WriteDeleteRecordAfterConfirmed()
         Me.TextBox7.Text += "'Delete The Record After User Approval" &
                             vbNewLine &
                             "Sub DeleteRecordAfterConfirmed()" &
@@ -380,7 +380,7 @@ Public Class Form3
     ''' Generates ResetAllControls. It refers to Me.Controls, so it only works when pasted into a
     ''' UserForm's code module. It does not depend on the grid.
     ''' </summary>
-    Private Sub Test7()
+    Private Sub WriteResetAllControls()
         Me.TextBox7.Text += "'Empty All Record Data From The Form" &
                         vbNewLine &
                         "Sub ResetAllControls()" &
@@ -411,24 +411,24 @@ Public Class Form3
     End Sub
 
     ''' <summary>
-    ''' Output order is fixed: Test1 resets TextBox7 and every later call appends, separated by
-    ''' blank lines.
+    ''' Output order is fixed: WriteCopyRecord resets TextBox7 and every later call appends,
+    ''' separated by blank lines.
     ''' </summary>
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         Me.TextBox7.TextAlign = HorizontalAlignment.Left
-        Call Test1()
+        Call WriteCopyRecord()
         Me.TextBox7.Text += vbNewLine & vbNewLine
-        Call Test2()
+        Call WriteCopyWithoutRepeat()
         Me.TextBox7.Text += vbNewLine & vbNewLine
-        Call Test3()
+        Call WriteSearchForRecord()
         Me.TextBox7.Text += vbNewLine & vbNewLine
-        Call Test4()
+        Call WriteEditOneRecord()
         Me.TextBox7.Text += vbNewLine & vbNewLine
-        Call Test5()
+        Call WriteDeleteRecord()
         Me.TextBox7.Text += vbNewLine & vbNewLine
-        Call Test6()
+        Call WriteDeleteRecordAfterConfirmed()
         Me.TextBox7.Text += vbNewLine & vbNewLine
-        Call Test7()
+        Call WriteResetAllControls()
         Me.TextBox7.Text += vbNewLine & vbNewLine
     End Sub
 
