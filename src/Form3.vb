@@ -73,11 +73,11 @@ Public Class Form3
     ''' the boxes end up holding whichever row comes last.
     ''' </summary>
     Private Sub FromDataGridView() 'نسخ البيانة من داخل الاوبجكت الى التكست بكس
-        Dim selectedCELVAL As Integer
+        Dim row As Integer
         For i = 0 To DataGridView1.SelectedCells.Count - 1
-            selectedCELVAL = DataGridView1.SelectedCells(i).RowIndex
-            TextBox5.Text = DataGridView1.Rows(selectedCELVAL).Cells(0).Value
-            TextBox6.Text = DataGridView1.Rows(selectedCELVAL).Cells(1).Value
+            row = DataGridView1.SelectedCells(i).RowIndex
+            TextBox5.Text = DataGridView1.Rows(row).Cells(0).Value
+            TextBox6.Text = DataGridView1.Rows(row).Cells(1).Value
         Next
     End Sub
 
@@ -111,7 +111,7 @@ Public Class Form3
         End If
     End Sub
 
-    Private Sub Form2_Closing(sender As Object, e As CancelEventArgs) Handles MyBase.Closing
+    Private Sub Form3_Closing(sender As Object, e As CancelEventArgs) Handles MyBase.Closing
         ' Disposing here and then showing the default Form1 instance returns the user to the main
         ' form whenever this one closes.
         Me.Dispose()

@@ -124,7 +124,7 @@ TBX1.Text & ".List = .Range(""" & TBX3.Text & ":" & TBX4.Text & """ & LastRow).V
         End If
     End Sub
 
-    Private Sub TextBox1_TextChanged(sender As Object, e As EventArgs) Handles TBX6.TextChanged
+    Private Sub TBX6_TextChanged(sender As Object, e As EventArgs) Handles TBX6.TextChanged
 
     End Sub
 

@@ -50,11 +50,11 @@ Public Class VBForm3
     End Sub
 
     Private Sub FromDataGridView()
-        Dim selectedCELVAL As Integer
+        Dim row As Integer
         For i = 0 To DataGridView1.SelectedCells.Count - 1
-            selectedCELVAL = DataGridView1.SelectedCells(i).RowIndex
-            TextBox5.Text = DataGridView1.Rows(selectedCELVAL).Cells(0).Value
-            TextBox6.Text = DataGridView1.Rows(selectedCELVAL).Cells(1).Value
+            row = DataGridView1.SelectedCells(i).RowIndex
+            TextBox5.Text = DataGridView1.Rows(row).Cells(0).Value
+            TextBox6.Text = DataGridView1.Rows(row).Cells(1).Value
         Next
     End Sub
 
