@@ -433,33 +433,33 @@ Public Class Form3
     End Sub
 
     Private Sub SheetTBX_KeyDown(sender As Object, e As KeyEventArgs) Handles SheetTBX.KeyDown
-        ' 13 is the Enter key. These handlers move focus DatabaseTBX → SearchCell → SearchColumn →
-        ' TextBox5 → TextBox6.
-        If e.KeyCode = 13 Then
+        ' These handlers move focus on Enter: DatabaseTBX → SearchCell → SearchColumn → TextBox5 →
+        ' TextBox6.
+        If e.KeyCode = Keys.Enter Then
             Call DatabaseTBX.Focus()
         End If
     End Sub
 
     Private Sub DatabaseTBX_KeyDown(sender As Object, e As KeyEventArgs) Handles DatabaseTBX.KeyDown
-        If e.KeyCode = 13 Then
+        If e.KeyCode = Keys.Enter Then
             Call SearchCell.Focus()
         End If
     End Sub
 
     Private Sub SearchCell_KeyDown(sender As Object, e As KeyEventArgs) Handles SearchCell.KeyDown
-        If e.KeyCode = 13 Then
+        If e.KeyCode = Keys.Enter Then
             Call SearchColumn.Focus()
         End If
     End Sub
 
     Private Sub SearchColumn_KeyDown(sender As Object, e As KeyEventArgs) Handles SearchColumn.KeyDown
-        If e.KeyCode = 13 Then
+        If e.KeyCode = Keys.Enter Then
             Call TextBox5.Focus()
         End If
     End Sub
 
     Private Sub TextBox5_KeyDown(sender As Object, e As KeyEventArgs) Handles TextBox5.KeyDown
-        If e.KeyCode = 13 Then
+        If e.KeyCode = Keys.Enter Then
             Call TextBox6.Focus()
         End If
     End Sub
