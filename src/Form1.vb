@@ -443,7 +443,7 @@ Public Class Form1
 
                 Dim filter As String = ComboBox1.Text
                 For i As Integer = 0 To DataGridView1.RowCount - 1
-                    DataGridView1.Rows(i).Visible = If(DataGridView1.Rows(i).Cells(1).Value = filter, True, False)
+                    DataGridView1.Rows(i).Visible = (DataGridView1.Rows(i).Cells(1).Value = filter)
                 Next
             End If
         Else

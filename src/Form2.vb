@@ -262,9 +262,7 @@ Public Class Form2
         If SaveFileDialog1.ShowDialog = DialogResult.OK Then
             ' False replaces the content of a file that the user chose to overwrite.
             WT = New StreamWriter(SaveFileDialog1.FileName, False)
-            Dim line As String
-            line = TextBox7.Text
-            WT.WriteLine(line)
+            WT.WriteLine(TextBox7.Text)
             WT.Close()
         End If
     End Sub

@@ -472,9 +472,7 @@ Public Class Form3
         If Me.SaveFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
             ' The writer replaces the content of a file that the user chose to overwrite.
             Dim writer As New IO.StreamWriter(SaveFileDialog1.FileName, False)
-            Dim data As String = ""
-            data = Me.TextBox7.Text
-            writer.WriteLine(data)
+            writer.WriteLine(Me.TextBox7.Text)
             writer.Close()
         End If
     End Sub

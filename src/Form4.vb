@@ -10,8 +10,7 @@ Public Class Form4
 #Region " Properties and Methods (Form and Controls) "
     Public Sub SetIcon()
         ' This uses the icon of the running executable instead of the one set in the designer.
-        Dim ico As Icon = Icon.ExtractAssociatedIcon(System.Reflection.Assembly.GetExecutingAssembly.Location)
-        Me.Icon = ico
+        Me.Icon = Icon.ExtractAssociatedIcon(System.Reflection.Assembly.GetExecutingAssembly.Location)
     End Sub
     Public Sub show_dataGridView()
         DataGridView1.Rows.Clear()

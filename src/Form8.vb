@@ -7,9 +7,8 @@ Public Class Form8
     End Sub
 
     Public Sub SetIcon()
-        Dim myAssembly As Assembly = Assembly.GetExecutingAssembly()
         ' This uses the executable's own icon as the form icon.
-        Me.Icon = System.Drawing.Icon.ExtractAssociatedIcon(myAssembly.Location)
+        Me.Icon = System.Drawing.Icon.ExtractAssociatedIcon(Assembly.GetExecutingAssembly().Location)
     End Sub
 
     ''' <summary>

@@ -232,7 +232,7 @@ Public Class MYSQLForm1
             For i As Integer = 0 To DataGridView1.RowCount - 1
                 ' Rows whose section differs are hidden, not removed, so an empty section shows
                 ' them all again.
-                DataGridView1.Rows(i).Visible = If(DataGridView1.Rows(i).Cells(1).Value = V, True, False)
+                DataGridView1.Rows(i).Visible = (DataGridView1.Rows(i).Cells(1).Value = V)
             Next
         End If
     End Sub

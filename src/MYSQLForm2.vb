@@ -154,7 +154,7 @@ Public Class MYSQLForm2
             If DataGridView1.Rows(i).Cells(0).Value <> TBX1.Text Then Continue For
             ' Each row becomes a line such as "id     INTEGER     NOT NULL     AUTO_INCREMENT,".
             ' The trailing comma holds because the PRIMARY KEY clause always follows.
-            txt1 = txt1 + DataGridView1.Rows(i).Cells(1).Value & "     " & TextBox7.Text + DataGridView1.Rows(i).Cells(2).Value & "     " & DataGridView1.Rows(i).Cells(3).Value & "     " & DataGridView1.Rows(i).Cells(4).Value & "," & vbNewLine
+            txt1 = txt1 + DataGridView1.Rows(i).Cells(1).Value & "     " & DataGridView1.Rows(i).Cells(2).Value & "     " & DataGridView1.Rows(i).Cells(3).Value & "     " & DataGridView1.Rows(i).Cells(4).Value & "," & vbNewLine
         Next
         Dim txt3 As String = ""
         Dim txt2 As String = ""

@@ -425,9 +425,7 @@ Public Class VBForm1
 
                 Dim readText() As String = System.IO.File.ReadAllLines(filePath)
 
-                Dim myd As Integer = readText.Length - 1
-
-                For k As Integer = (0) To myd
+                For k As Integer = 0 To readText.Length - 1
 
                     ' change the line to allow to searchline
 
@@ -435,7 +433,7 @@ Public Class VBForm1
 
                     ' Every line whose trimmed title matches is replaced, so duplicate titles are
                     ' all overwritten with the same record.
-                    If mySplit(2).Trim.ToString = TextBox2.Text.Trim Then
+                    If mySplit(2).Trim = TextBox2.Text.Trim Then
 
 
                         readText(k) = myLine
@@ -487,15 +485,13 @@ Public Class VBForm1
 
                 Dim readText() As String = System.IO.File.ReadAllLines(filePath)
 
-                Dim myd As Integer = readText.Length - 1
-
-                For k As Integer = (0) To myd
+                For k As Integer = 0 To readText.Length - 1
 
                     ' change the line to allow to searchline
 
                     Dim mySplit() As String = readText(k).Split("!")
 
-                    If mySplit(2).Trim.ToString = TextBox2.Text.Trim Then
+                    If mySplit(2).Trim = TextBox2.Text.Trim Then
 
 
                         readText(k) = myLine
