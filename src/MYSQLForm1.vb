@@ -87,14 +87,14 @@ Public Class MYSQLForm1
     Private Sub InsertData()
         If Not ComboBox1.Text.Trim = "" Then
             Dim MyAddress As String = "MYSQLForm1.yam"
-            Dim W As New IO.StreamWriter(MyAddress, True)
+            Dim MyWriter As New IO.StreamWriter(MyAddress, True)
             ' Each line holds five fields separated by "!": folder, section, title, code, note. A
             ' "!" in the code or note is stored as "<sep>"; one inside the other fields shifts the
             ' later fields when the line is split. Line feeds are stored as "<ss>" so each record
             ' stays on one line.
             Dim MyData As String = TextBox1.Text & "!" & ComboBox1.Text & "!" & TextBox2.Text & "!" & TextBox3.Text.Replace(ControlChars.Lf, "<ss>").Replace("!", "<sep>") & "!" & TextBox4.Text.Replace(ControlChars.Lf, "<ss>").Replace("!", "<sep>")
-            W.WriteLine(MyData)
-            W.Close()
+            MyWriter.WriteLine(MyData)
+            MyWriter.Close()
             Inserted = True
         Else
             MessageBox.Show("من فضلك اختار القسم المناسب")
@@ -108,25 +108,25 @@ Public Class MYSQLForm1
                 MessageBox.Show("من فضلك ادخل عنوان مناسب")
             Else
                 ' An absent file is created empty, so the first record can be inserted.
-                Dim R As New IO.StreamReader(New IO.FileStream("MYSQLForm1.yam", IO.FileMode.OpenOrCreate))
-                Dim A As String = ""
+                Dim MyReader As New IO.StreamReader(New IO.FileStream("MYSQLForm1.yam", IO.FileMode.OpenOrCreate))
+                Dim MyLine As String = ""
                 Dim MyCheck As Boolean = False
                 Do
-                    A = R.ReadLine
+                    MyLine = MyReader.ReadLine
                     ' An empty string equals Nothing here, so a blank line ends the duplicate scan
                     ' just like the end of the file.
-                    If A <> Nothing Then
-                        Dim B() As String = A.Split("!")
+                    If MyLine <> Nothing Then
+                        Dim MyFields() As String = MyLine.Split("!")
                         ' The title is trimmed, as edit and delete match it. A line with fewer than
                         ' three fields throws, and the Catch below shows the message.
-                        If B(2).Trim = TextBox2.Text.Trim Then
+                        If MyFields(2).Trim = TextBox2.Text.Trim Then
                             MessageBox.Show("هذا العنوان مكرر مسبقا")
                             MyCheck = True
                             Exit Do
                         End If
                     End If
-                Loop Until A = Nothing
-                R.Close()
+                Loop Until MyLine = Nothing
+                MyReader.Close()
                 If MyCheck = False Then
                     InsertData()
                 End If
@@ -142,16 +142,16 @@ Public Class MYSQLForm1
             Dim MyAddress As String = "MYSQLForm1.yam"
             Dim MyData As String = TextBox1.Text & "!" & ComboBox1.Text & "!" & TextBox2.Text & "!" & TextBox3.Text.Replace(ControlChars.Lf, "<ss>").Replace("!", "<sep>") & "!" & TextBox4.Text.Replace(ControlChars.Lf, "<ss>").Replace("!", "<sep>")
             If IO.File.Exists(MyAddress) Then
-                Dim A() As String = IO.File.ReadAllLines(MyAddress)
-                For i As Integer = 0 To A.Length - 1
-                    Dim B() As String = A(i).Split("!")
+                Dim MyLines() As String = IO.File.ReadAllLines(MyAddress)
+                For i As Integer = 0 To MyLines.Length - 1
+                    Dim MyFields() As String = MyLines(i).Split("!")
                     ' The title is the key. Every line whose trimmed title matches is replaced, so
                     ' changing the title while editing matches no line and writes nothing new.
-                    If B(2).Trim = TextBox2.Text.Trim Then
-                        A(i) = MyData
+                    If MyFields(2).Trim = TextBox2.Text.Trim Then
+                        MyLines(i) = MyData
                     End If
                 Next
-                IO.File.WriteAllLines(MyAddress, A)
+                IO.File.WriteAllLines(MyAddress, MyLines)
             Else
                 MsgBox("The File is not Found")
             End If
@@ -166,16 +166,16 @@ Public Class MYSQLForm1
             ' The grid skips it because its section is "-".
             Dim MyData As String = TextBox1.Text & "!-!-!-!-"
             If IO.File.Exists(MyAddress) Then
-                Dim A() As String = IO.File.ReadAllLines(MyAddress)
-                For i As Integer = 0 To A.Length - 1
-                    Dim B() As String = A(i).Split("!")
+                Dim MyLines() As String = IO.File.ReadAllLines(MyAddress)
+                For i As Integer = 0 To MyLines.Length - 1
+                    Dim MyFields() As String = MyLines(i).Split("!")
                     ' Deletion also matches on the trimmed title, so all records sharing that
                     ' title are marked deleted.
-                    If B(2).Trim = TextBox2.Text.Trim Then
-                        A(i) = MyData
+                    If MyFields(2).Trim = TextBox2.Text.Trim Then
+                        MyLines(i) = MyData
                     End If
                 Next
-                IO.File.WriteAllLines(MyAddress, A)
+                IO.File.WriteAllLines(MyAddress, MyLines)
             Else
                 MsgBox("The File is not Found")
             End If
@@ -186,14 +186,14 @@ Public Class MYSQLForm1
     Sub ShowdataGridView()
         DataGridView1.Rows.Clear()
         If Not IO.File.Exists("MYSQLForm1.yam") Then Exit Sub
-        Using r As New IO.StreamReader("MYSQLForm1.yam")
-            While Not r.Peek = -1
-                Dim X As String = r.ReadLine
-                Dim S() As String = X.Split("!")
-                ' Every line needs at least five fields, or indexing S throws. A blank line splits
-                ' into a single field.
-                If S(1) <> "-" Then
-                    DataGridView1.Rows.Add(S(0), S(1), S(2), S(3), S(4))
+        Using MyReader As New IO.StreamReader("MYSQLForm1.yam")
+            While Not MyReader.Peek = -1
+                Dim MyLine As String = MyReader.ReadLine
+                Dim MyFields() As String = MyLine.Split("!")
+                ' Every line needs at least five fields, or indexing MyFields throws. A blank line
+                ' splits into a single field.
+                If MyFields(1) <> "-" Then
+                    DataGridView1.Rows.Add(MyFields(0), MyFields(1), MyFields(2), MyFields(3), MyFields(4))
                 End If
             End While
         End Using
@@ -228,11 +228,11 @@ Public Class MYSQLForm1
                 DataGridView1.Rows(i).Visible = True
             Next
         Else
-            Dim V As String = ComboBox1.Text
+            Dim MySection As String = ComboBox1.Text
             For i As Integer = 0 To DataGridView1.RowCount - 1
                 ' Rows whose section differs are hidden, not removed, so an empty section shows
                 ' them all again.
-                DataGridView1.Rows(i).Visible = (DataGridView1.Rows(i).Cells(1).Value = V)
+                DataGridView1.Rows(i).Visible = (DataGridView1.Rows(i).Cells(1).Value = MySection)
             Next
         End If
     End Sub
@@ -350,13 +350,13 @@ Public Class MYSQLForm1
         Inserted = False
         CheckData()
         If Not Inserted Then Exit Sub
-        Dim A As String = TextBox1.Text
-        Dim C As String = ComboBox1.Text
+        Dim MyFolder As String = TextBox1.Text
+        Dim MySection As String = ComboBox1.Text
         ShowdataGridView()
-        TextBox1.Text = A
+        TextBox1.Text = MyFolder
         ' With a DropDownList, the text only takes effect if it matches an item of the current
         ' folder. Matching "انشاء جدول" or "تعديل/حذف جدول" hides this form.
-        ComboBox1.Text = C
+        ComboBox1.Text = MySection
         TextBox2.Text = ""
         TextBox3.Text = ""
         TextBox4.Text = ""
@@ -366,22 +366,22 @@ Public Class MYSQLForm1
     '---------------------- زرار التعديل ----------------------'
     Private Sub Button2_Click_1(sender As Object, e As EventArgs) Handles Button2.Click
         EditData()
-        Dim A As String = TextBox1.Text
-        Dim C As String = ComboBox1.Text
+        Dim MyFolder As String = TextBox1.Text
+        Dim MySection As String = ComboBox1.Text
         ShowdataGridView()
-        TextBox1.Text = A
-        ComboBox1.Text = C
+        TextBox1.Text = MyFolder
+        ComboBox1.Text = MySection
         FilterForComboBox1()
     End Sub
 
     '---------------------- زرار المسح ----------------------'
     Private Sub Button4_Click_1(sender As Object, e As EventArgs) Handles Button4.Click
         DeleteData()
-        Dim A As String = TextBox1.Text
-        Dim C As String = ComboBox1.Text
+        Dim MyFolder As String = TextBox1.Text
+        Dim MySection As String = ComboBox1.Text
         ShowdataGridView()
-        TextBox1.Text = A
-        ComboBox1.Text = C
+        TextBox1.Text = MyFolder
+        ComboBox1.Text = MySection
         TextBox2.Text = ""
         TextBox3.Text = ""
         TextBox4.Text = ""
