@@ -177,11 +177,11 @@ Public Class Form1
                     ' In Visual Basic an empty string equals Nothing, so a blank line ends the
                     ' scan just as the end of the file does. Titles after it are not checked.
                     If LINE <> Nothing Then
-                        Dim LINES() As String = LINE.Split("|")
+                        Dim parts() As String = LINE.Split("|")
                         ' Titles are trimmed, as edit and delete match them. Deleted records carry
                         ' "-" as their title, so the title "-" counts as taken once anything has
                         ' been deleted.
-                        If LINES(2).Trim = TextBox2.Text.Trim Then
+                        If parts(2).Trim = TextBox2.Text.Trim Then
                             MessageBox.Show("هذا العنوان مكرر مسبقا")
                             Flag = True
                             Exit Do
@@ -257,11 +257,11 @@ Public Class Form1
         Using SR As New StreamReader("VBAForm1.yam")
             Do Until SR.Peek = -1
                 Dim read As String = SR.ReadLine()
-                Dim LINES() As String = read.Split("|")
+                Dim parts() As String = read.Split("|")
                 ' Deleted records stay in the file as "folder|-|-|-|-" and are skipped here by
-                ' their "-" section. Every line needs at least five fields, or LINES(4) throws.
-                If LINES(1) <> "-" Then
-                    DataGridView1.Rows.Add(LINES(0), LINES(1), LINES(2), LINES(3), LINES(4))
+                ' their "-" section. Every line needs at least five fields, or parts(4) throws.
+                If parts(1) <> "-" Then
+                    DataGridView1.Rows.Add(parts(0), parts(1), parts(2), parts(3), parts(4))
                 End If
             Loop
         End Using
